@@ -1,0 +1,4 @@
+Partial Public Class mFrmMT0732
+    Inherits System.Windows.Forms.Form
+
+End Class
