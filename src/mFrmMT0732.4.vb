@@ -16,14 +16,6 @@ Partial Public Class mFrmMT0732
 
     'コンボボックス位置定数
 
-    ''' <summary>
-    ''' Absolute x positions used only by the drop-down handlers, unlike C_Left_E and C_Left_F,
-    ''' which are offsets from mintPosX.
-    ''' </summary>
-    Private Const C_ComboBoxX_From As Integer = 333 + 40
-    Private Const C_ComboBoxX_To As Integer = 568 + 40
-    Private Const C_ComboBoxX_From_Min As Integer = 515 + 40
-    Private Const C_ComboBoxX_To_Min As Integer = 750 + 40
 #End Region
 
 #Region " Windows フォーム デザイナで生成されたコード "
