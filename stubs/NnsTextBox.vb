@@ -2,7 +2,7 @@
 ' スタブ: 共通ライブラリ NnsTextBox（入力チェック付きテキストボックス）の代替。
 ' 離れるとき NnsExitCheck なら NnsMinValue～NnsMaxValue の範囲チェックを行い、
 ' 範囲外・数値以外は NnsMsg を表示して NnsErrValue を立て、フォーカスを戻す。
-' このチェックはフォームの LostFocus 処理より先に行う。Enter で次の項目へ移る。
+' このチェックはフォームの LostFocus 処理より先に行う（Validating）。Enter で次の項目へ移る。
 '====================================================================
 Namespace NnsTextBox
 
@@ -35,23 +35,19 @@ Namespace NnsTextBox
         Public Property Nnsﾏｲﾅｽ As Boolean
 
         '********************************************************************
-        '　範囲チェック（フォームの LostFocus より先）
+        '　範囲チェック（離れるとき、フォームの LostFocus より先。エラーなら離さない）
         '********************************************************************
-        Protected Overrides Sub OnLostFocus(ByVal e As EventArgs)
+        Protected Overrides Sub OnValidating(ByVal e As ComponentModel.CancelEventArgs)
             NnsErrValue = False
             If NnsExitCheck And NnsMode = USE_MODE.MinMax And Text <> "" Then
                 Dim decValue As Decimal
                 If Not Decimal.TryParse(Text, decValue) OrElse decValue < NnsMinValue OrElse decValue > NnsMaxValue Then
                     NnsErrValue = True
-                    BeginInvoke(New MethodInvoker(AddressOf subErr_Disp))
+                    e.Cancel = True
+                    MessageBox.Show(NnsMsg)
                 End If
             End If
-            MyBase.OnLostFocus(e)
-        End Sub
-
-        Private Sub subErr_Disp()
-            MessageBox.Show(NnsMsg)
-            Focus()
+            MyBase.OnValidating(e)
         End Sub
 
         '********************************************************************

@@ -53,6 +53,15 @@ Namespace frmMASTER_GET
         End Sub
 
         '********************************************************************
+        '　表示（閉じたら Windows と同じく元の画面の入力欄へフォーカスを戻す）
+        '********************************************************************
+        Public Shadows Function ShowDialog() As DialogResult
+            Dim ctlPrev As Control = If(Form.ActiveForm Is Nothing, Nothing, Form.ActiveForm.ActiveControl)
+            ShowDialog = MyBase.ShowDialog()
+            If ctlPrev IsNot Nothing Then ctlPrev.Focus()
+        End Function
+
+        '********************************************************************
         '　表示のたびに一覧を読み直す
         '********************************************************************
         Protected Overrides Sub OnVisibleChanged(ByVal e As EventArgs)

@@ -75,6 +75,10 @@ Public Class 起動画面
         Return 待つ(Function() Application.OpenForms.Cast(Of Form).LastOrDefault(Function(f) f.Visible And f.GetType.Name = strType))
     End Function
 
+    Public Function ダイアログ有(ByVal strType As String) As Boolean
+        Return 値(Function() Application.OpenForms.Cast(Of Form).Any(Function(f) f.Visible And f.GetType.Name = strType))
+    End Function
+
     '/// <summary>メッセージボックスの文を読み、Enter で閉じる</summary>
     Public Function メッセージ() As String
         Dim frmMsg As Form = ダイアログ("MessageBoxForm")
@@ -137,6 +141,8 @@ Public Class 起動画面
                 frm.BeginInvoke(New MethodInvoker(Sub() lstForm.ForEach(Sub(x) x.Close())))
                 Threading.Thread.Sleep(300)
             Next
+            '入力エラーで閉じられないときはメッセージループを終える
+            If Not mthrUI.Join(5000) AndAlso frm.IsHandleCreated Then frm.BeginInvoke(New MethodInvoker(AddressOf Application.ExitThread))
             mthrUI.Join(10000)
         Finally
             IO.File.WriteAllText(mstrINI, mstrINI元)
