@@ -3,12 +3,6 @@
 '====================================================================
 Public Class 店舗範囲テスト
 
-    '/// <summary>フォーカスのある欄の内容を打ち替える</summary>
-    Private Sub 打替(ByVal g As 起動画面, ByVal strText As String)
-        g.キー("End BackSpace BackSpace BackSpace BackSpace BackSpace")
-        If strText <> "" Then g.入力(strText)
-    End Sub
-
     Private Function フォーカス(ByVal g As 起動画面) As String
         Return g.値(Function() g.frm.ActiveControl.Name)
     End Function
@@ -17,14 +11,14 @@ Public Class 店舗範囲テスト
     Public Sub 店舗コードを入れて離れると店舗名を出し空欄は初期値に戻す()
         Using g As New 起動画面()
             Assert.Equal("", g.文("lbl店舗NmFrom"))       '0 は名称なし
-            打替(g, "5")
+            g.打替("5")
             g.キー("Tab")
             Assert.Equal("秋田店", g.文("lbl店舗NmFrom"))
-            打替(g, "500")
+            g.打替("500")
             g.キー("shift+Tab")
             Assert.Equal("", g.文("lbl店舗NmTo"))          '未登録の店舗
             g.キー("Tab")
-            打替(g, "")
+            g.打替("")
             g.キー("shift+Tab")
             Assert.Equal("99999", g.文("txt店舗To"))
             Assert.Equal("txt店舗To", フォーカス(g))
@@ -34,9 +28,9 @@ Public Class 店舗範囲テスト
     <Fact>
     Public Sub FromがToより大きいとメッセージ16を出しToに戻る()
         Using g As New 起動画面()
-            打替(g, "10")
+            g.打替("10")
             g.キー("Tab")
-            打替(g, "5")
+            g.打替("5")
             g.キー("shift+Tab")
             Assert.Equal("範囲の指定が正しくありません。", g.文("lblFP_MSG"))
             Assert.Equal("txt店舗To", フォーカス(g))
@@ -46,19 +40,19 @@ Public Class 店舗範囲テスト
     <Fact>
     Public Sub 数値でない入力は欄のメッセージを出しフォーカスを戻す()
         Using g As New 起動画面()
-            打替(g, "abc")
+            g.打替("abc")
             g.キー("Tab")
             Assert.Equal("入力は 0-99999 です。", g.メッセージ())
             g.待つ(Function() フォーカス(g) = "txt店舗From")
             Assert.Equal("abc", g.文("txt店舗From"))
-            打替(g, "1")              '直さないと画面を閉じられない
+            g.打替("1")              '直さないと画面を閉じられない
         End Using
     End Sub
 
     <Fact>
     Public Sub EnterでFromをToへ写す()
         Using g As New 起動画面()
-            打替(g, "7")
+            g.打替("7")
             g.キー("Return")
             Assert.Equal("7", g.文("txt店舗To"))
             Assert.Equal("txt店舗To", フォーカス(g))

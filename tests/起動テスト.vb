@@ -3,12 +3,6 @@
 '====================================================================
 Public Class 起動テスト
 
-    '/// <summary>キー n（1～12 の表示位置）の見出し・名称と、有効表示か</summary>
-    Private Function キー表示(ByVal g As 起動画面, ByVal intI As Integer) As String
-        Dim lbl As Control = g.部品("lblFP_KEY" & intI)
-        Return g.値(Function() lbl.Text.Replace(vbCrLf, " ") & If(lbl.ForeColor = SystemColors.GrayText, "(無効)", ""))
-    End Function
-
     <Fact>
     Public Sub 起動するとヘッダーとファンクションキーを表示する()
         Using g As New 起動画面()
@@ -19,7 +13,7 @@ Public Class 起動テスト
                          String.Concat(Enumerable.Range(3, 7).Select(Function(i) g.文("lblHP_NAME" & i))))
             Assert.Equal(New String() {"F1 終了", " (無効)", "F3 中止", " (無効)", "F5 表示(無効)", "F6 即印字(無効)", "F7 ＰＤＦ(無効)",
                                        "F8 ＣＳＶ(無効)", " (無効)", " (無効)", " (無効)", "F12 実行"},
-                         Enumerable.Range(1, 12).Select(Function(i) キー表示(g, i)).ToArray())
+                         Enumerable.Range(1, 12).Select(Function(i) g.キー表示(i)).ToArray())
             '店舗範囲は初期値
             Assert.Equal("0", g.文("txt店舗From"))
             Assert.Equal("99999", g.文("txt店舗To"))
@@ -60,12 +54,12 @@ Public Class 起動テスト
             g.キー("F3")
             g.xdotool("keydown shift")
             Try
-                g.待つ(Function() キー表示(g, 1) = "F1  担当者")
-                Assert.Equal("F5  設定", キー表示(g, 5))
+                g.待つ(Function() g.キー表示(1) = "F1  担当者")
+                Assert.Equal("F5  設定", g.キー表示(5))
             Finally
                 g.xdotool("keyup shift")
             End Try
-            g.待つ(Function() キー表示(g, 1) = "F1 終了")
+            g.待つ(Function() g.キー表示(1) = "F1 終了")
         End Using
     End Sub
 

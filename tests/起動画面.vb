@@ -92,8 +92,8 @@ Public Class 起動画面
         Return 値(Function() If(ctlParent, frm).Controls.Find(strName, True)(0))
     End Function
 
-    Public Function 文(ByVal strName As String) As String
-        Dim ctl As Control = 部品(strName)
+    Public Function 文(ByVal strName As String, Optional ByVal ctlParent As Control = Nothing) As String
+        Dim ctl As Control = 部品(strName, ctlParent)
         Return 値(Function() ctl.Text)
     End Function
 
@@ -105,6 +105,18 @@ Public Class 起動画面
     Public Sub 入力(ByVal strText As String)
         xdotool("type --delay 60 " & strText)
     End Sub
+
+    '/// <summary>フォーカスのある欄の内容を打ち替える</summary>
+    Public Sub 打替(ByVal strText As String)
+        キー("End BackSpace BackSpace BackSpace BackSpace BackSpace")
+        If strText <> "" Then 入力(strText)
+    End Sub
+
+    '/// <summary>キー表示位置 n（1～12）の見出し・名称と、無効表示か</summary>
+    Public Function キー表示(ByVal intI As Integer) As String
+        Dim lbl As Control = 部品("lblFP_KEY" & intI)
+        Return 値(Function() lbl.Text.Replace(vbCrLf, " ") & If(lbl.ForeColor = SystemColors.GrayText, "(無効)", ""))
+    End Function
 
     '/// <summary>部品の左上付近を実クリック</summary>
     Public Sub クリック(ByVal ctl As Control, Optional ByVal strButton As String = "click 1")
