@@ -130,7 +130,20 @@ Public Module ModMT0732_Main
         gFrmMs_Get = New frmMASTER_GET.mfrmMASTER_GET
         gFrm集計明細 = New cls共通処理.frm集計明細
 
-        Application.Run(New mFrmMT0732)
+        Dim frmMain As New mFrmMT0732
+        AddHandler frmMain.FormClosed, AddressOf subComboBox_幅戻し
+        Application.Run(frmMain)
+    End Sub
+
+    '********************************************************************
+    '　Mono の ComboBox は幅 20 のまま破棄すると、一度フォーカスを受けた内部の
+    '　入力欄が止まらなくなり終了できない。閉じたら幅を戻してから破棄させる。
+    '********************************************************************
+    Private Sub subComboBox_幅戻し(ByVal sender As Object, ByVal e As FormClosedEventArgs)
+        With DirectCast(sender, mFrmMT0732)
+            .cbo店舗From.Width = 200
+            .cbo店舗To.Width = 200
+        End With
     End Sub
 #End Region
 

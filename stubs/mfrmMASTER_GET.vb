@@ -53,10 +53,12 @@ Namespace frmMASTER_GET
         End Sub
 
         '********************************************************************
-        '　表示（閉じたら Windows と同じく元の画面の入力欄へフォーカスを戻す）
+        '　表示（Windows と同じく、開くとき元の画面の入力欄にフォーカスがあり、閉じたら戻す）
         '********************************************************************
         Public Shadows Function ShowDialog() As DialogResult
-            Dim ctlPrev As Control = If(Form.ActiveForm Is Nothing, Nothing, Form.ActiveForm.ActiveControl)
+            Dim frmOwner As Form = If(Form.ActiveForm, Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) f.Visible And f IsNot Me))
+            Dim ctlPrev As Control = If(frmOwner Is Nothing, Nothing, frmOwner.ActiveControl)
+            If ctlPrev IsNot Nothing Then ctlPrev.Focus()
             ShowDialog = MyBase.ShowDialog()
             If ctlPrev IsNot Nothing Then ctlPrev.Focus()
         End Function

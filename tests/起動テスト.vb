@@ -66,6 +66,7 @@ Public Class 起動テスト
     <Fact>
     Public Sub F1でプログラムを終了する()
         Using g As New 起動画面()
+            g.キー("Tab Tab")          'コンボにフォーカスを通してからでも終了できる
             g.キー("F1")
             Assert.True(g.終了した())
         End Using
