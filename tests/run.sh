@@ -15,7 +15,7 @@ lpadmin -d PDF
 dotnet build tests/MT0732.Tests.vbproj -nologo -v q
 RUNNER=$(ls ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe)
 RESULT=$(mktemp)
-export MONO_IOMAP=all
+export MONO_IOMAP=all MONO_WINFORMS_XIM_STYLE=disabled
 xvfb-run -a -s "-screen 0 1280x1024x24" bash -c 'openbox >/dev/null 2>&1 & sleep 1; mono "$0" tests/bin/Debug/net48/MT0732.Tests.dll -noshadow -parallel none -xml "$1"' "$RUNNER" "$RESULT" || STATUS=$?
 python3 - "$RESULT" <<'PY'
 import sys, xml.etree.ElementTree as E
