@@ -51,14 +51,6 @@ Namespace NnsTextBox
         End Sub
 
         '********************************************************************
-        '　Alt と同時の文字は入れない（Windows では WM_SYSCHAR で入らない）
-        '********************************************************************
-        Protected Overrides Sub OnKeyPress(ByVal e As KeyPressEventArgs)
-            If (Control.ModifierKeys And Keys.Alt) = Keys.Alt Then e.Handled = True
-            MyBase.OnKeyPress(e)
-        End Sub
-
-        '********************************************************************
         '　Enter で次の項目へ
         '********************************************************************
         Protected Overrides Sub OnKeyDown(ByVal e As KeyEventArgs)
