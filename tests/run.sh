@@ -14,12 +14,23 @@ lpadmin -p PDF -E -v cups-pdf:/ -P /usr/share/ppd/cups-pdf/CUPS-PDF_opt.ppd
 lpadmin -d PDF
 dotnet build tests/MT0732.Tests.vbproj -nologo -v q
 RUNNER=$(ls ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe)
-RESULT=$(mktemp)
 export MONO_IOMAP=all MONO_WINFORMS_XIM_STYLE=disabled
-xvfb-run -a -s "-screen 0 1280x1024x24" bash -c 'openbox >/dev/null 2>&1 & sleep 1; mono "$0" tests/bin/Debug/net48/MT0732.Tests.dll -noshadow -parallel none -xml "$1"' "$RUNNER" "$RESULT" || STATUS=$?
-python3 - "$RESULT" <<'PY'
+# xunit を Xvfb と openbox の上で実行する（引数は xunit への追加の引数）
+xunit() {
+  xvfb-run -a -s "-screen 0 1280x1024x24" bash -c 'openbox >/dev/null 2>&1 & sleep 1; mono "$@"' \
+    xunit "$RUNNER" tests/bin/Debug/net48/MT0732.Tests.dll -noshadow -parallel none "$@" || true
+}
+RESULT=$(mktemp); RETRY=$(mktemp)
+xunit -xml "$RESULT"
+# 起動直後の X のフォーカス待ちで実キーが落ちることがあるため、失敗したテストは 1 回だけやり直す
+FAILED=$(python3 -c 'import sys,xml.etree.ElementTree as E; print(" ".join("-method " + t.get("name") for t in E.parse(sys.argv[1]).iter("test") if t.get("result") != "Pass"))' "$RESULT")
+if [ -n "$FAILED" ]; then xunit $FAILED -xml "$RETRY"; else echo '<assemblies/>' > "$RETRY"; fi
+python3 - "$RESULT" "$RETRY" <<'PY'
 import sys, xml.etree.ElementTree as E
-r = [t.get("result") for t in E.parse(sys.argv[1]).iter("test")]
-print(f"{r.count('Pass')} passed, {len(r) - r.count('Pass')} failed")
+res = {t.get("name"): t.get("result") for t in E.parse(sys.argv[1]).iter("test")}
+retry = {t.get("name"): t.get("result") for t in E.parse(sys.argv[2]).iter("test")}
+res.update(retry)
+failed = sum(r != "Pass" for r in res.values())
+print(f"{len(res) - failed} passed, {failed} failed")
+sys.exit(1 if failed or not res else 0)
 PY
-exit ${STATUS:-0}

@@ -43,6 +43,11 @@ Public Class 起動画面
         'ヘッダーが表示されるか、メッセージが出るまで待つ
         待つ(Function() frm.Controls.Find("lblHP_NAME0", True)(0).Text <> "" Or
                        Application.OpenForms.Cast(Of Form).Any(Function(f) f.Visible And f.GetType.Name = "MessageBoxForm"))
+        'キーが届くよう、ウィンドウがアクティブになるのを待つ（届かなくても続ける）
+        For intI As Integer = 1 To 30
+            If 値(Function() Form.ActiveForm IsNot Nothing) Then Exit For
+            Threading.Thread.Sleep(100)
+        Next
     End Sub
 
     '/// <summary>画面の例外を記録する（画面を閉じた後のものは除く）</summary>
@@ -83,7 +88,15 @@ Public Class 起動画面
     Public Function メッセージ() As String
         Dim frmMsg As Form = ダイアログ("MessageBoxForm")
         Dim strMsg As String = 値(Function() CStr(frmMsg.GetType.GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(frmMsg)))
-        キー("Return")
+        'まだフォーカスが無く Enter が届かなかったときは押し直す
+        For intI As Integer = 1 To 5
+            キー("Return")
+            Try
+                If Not CBool(frmMsg.Invoke(New Func(Of Boolean)(Function() frmMsg.Visible))) Then Exit For
+            Catch ex As Exception                      'メッセージが閉じた
+                Exit For
+            End Try
+        Next
         Return strMsg
     End Function
 
@@ -108,8 +121,12 @@ Public Class 起動画面
 
     '/// <summary>フォーカスのある欄の内容を打ち替える</summary>
     Public Sub 打替(ByVal strText As String)
-        キー("End BackSpace BackSpace BackSpace BackSpace BackSpace")
-        If strText <> "" Then 入力(strText)
+        '起動直後などでキーが届かなかったときは打ち直す
+        For intI As Integer = 1 To 3
+            キー("End BackSpace BackSpace BackSpace BackSpace BackSpace")
+            If strText <> "" Then 入力(strText)
+            If 値(Function() frm.ActiveControl.Text) = strText Then Exit For
+        Next
     End Sub
 
     '/// <summary>キー表示位置 n（1～12）の見出し・名称と、無効表示か</summary>
@@ -155,7 +172,7 @@ Public Class 起動画面
             Next
             '入力エラーで閉じられないときはメッセージループを終える
             If Not mthrUI.Join(5000) AndAlso frm.IsHandleCreated Then frm.BeginInvoke(New MethodInvoker(AddressOf Application.ExitThread))
-            mthrUI.Join(10000)
+            If Not mthrUI.Join(10000) Then Throw New TimeoutException("画面が終了しない")
         Finally
             IO.File.WriteAllText(mstrINI, mstrINI元)
         End Try
