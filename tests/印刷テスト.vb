@@ -6,10 +6,7 @@ Public Class 印刷テスト
 
     '/// <summary>店舗 1～7 を検索し、画面取込みの代わりを用意する</summary>
     Private Sub 検索と画面取込(ByVal g As 起動画面)
-        g.打替("1")
-        g.キー("Tab")
-        g.打替("7")
-        g.キー("shift+Tab F12")
+        g.範囲検索("1", "7")
         g.ダイアログ("frm集計明細")
         g.キー("Return")
         g.待つ(Function() g.部品("txtTENPO_01").Visible)

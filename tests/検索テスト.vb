@@ -10,18 +10,10 @@ Public Class 検索テスト
         Return g.文("txtTENPO_" & strNo) & " " & g.文("lblNAME_" & strNo) & " " & g.文("txtKOSU_" & strNo)
     End Function
 
-    Private Sub 範囲検索(ByVal g As 起動画面, ByVal strFrom As String, ByVal strTo As String)
-        g.打替(strFrom)
-        g.キー("Tab")
-        g.打替(strTo)
-        g.キー("shift+Tab")
-        g.キー("F12")
-    End Sub
-
     <Fact>
     Public Sub F12で範囲の全店舗を店舗毎の合計で表示する()
         Using g As New 起動画面()
-            範囲検索(g, "1", "7")
+            g.範囲検索("1", "7")
             Dim frm集計 As Form = g.ダイアログ("frm集計明細")
             Assert.Equal("店舗：1 ～ 7" & vbCrLf & "集計項目：31", g.文("lblCond", frm集計))
             g.キー("Return")
@@ -40,7 +32,7 @@ Public Class 検索テスト
     <Fact>
     Public Sub 棚卸Type1は項目32を集計する()
         Using g As New 起動画面("棚卸Type=1")
-            範囲検索(g, "2", "2")
+            g.範囲検索("2", "2")
             Dim frm集計 As Form = g.ダイアログ("frm集計明細")
             Assert.Equal("店舗：2 ～ 2" & vbCrLf & "集計項目：32", g.文("lblCond", frm集計))
             g.キー("Return")
@@ -61,7 +53,7 @@ Public Class 検索テスト
             g.ダイアログ("frm集計明細")
             g.キー("Escape")
             Assert.Equal("処理を中止しました。", g.メッセージ())
-            範囲検索(g, "100", "200")
+            g.範囲検索("100", "200")
             g.ダイアログ("frm集計明細")
             g.キー("Return")
             Assert.Equal("データが存在していません。", g.メッセージ())
@@ -83,7 +75,7 @@ Public Class 検索テスト
     <Fact>
     Public Sub F3で店舗範囲を初期値に戻し表示を消す()
         Using g As New 起動画面()
-            範囲検索(g, "1", "7")
+            g.範囲検索("1", "7")
             g.ダイアログ("frm集計明細")
             g.キー("Return")
             g.待つ(Function() 行(g, 1) <> "")

@@ -129,6 +129,15 @@ Public Class 起動画面
         Next
     End Sub
 
+    '/// <summary>店舗範囲を入れて F12 を押す（From に入力中から）</summary>
+    Public Sub 範囲検索(ByVal strFrom As String, ByVal strTo As String)
+        打替(strFrom)
+        キー("Tab")
+        打替(strTo)
+        キー("shift+Tab")
+        キー("F12")
+    End Sub
+
     '/// <summary>キー表示位置 n（1～12）の見出し・名称と、無効表示か</summary>
     Public Function キー表示(ByVal intI As Integer) As String
         Dim lbl As Control = 部品("lblFP_KEY" & intI)
