@@ -8,12 +8,16 @@ if ! dpkg -s $PKGS >/dev/null 2>&1; then
   DEBIAN_FRONTEND=noninteractive apt-get install -y --no-install-recommends $PKGS
 fi
 # プリンターの代わり：CUPS の仮想 PDF プリンター（出力は ~/PDF/）
-pgrep -x cupsd >/dev/null || /usr/sbin/cupsd
-for i in $(seq 1 20); do lpstat -r >/dev/null 2>&1 && break; sleep 0.5; done
-lpadmin -p PDF -E -v cups-pdf:/ -P /usr/share/ppd/cups-pdf/CUPS-PDF_opt.ppd
+# lpstat -r は止まっていても 0 を返すので文言で待つ（apt の postinst が再起動中のこともある）
+for i in $(seq 1 60); do
+  LC_ALL=C lpstat -r 2>/dev/null | grep -q "^scheduler is running" && break
+  pgrep -x cupsd >/dev/null || /usr/sbin/cupsd
+  sleep 0.5
+done
+lpadmin -p PDF -E -v cups-pdf:/ -P /usr/share/ppd/cups-pdf/CUPS-PDF_opt.ppd || { tail -20 /var/log/cups/error_log; exit 1; }
 lpadmin -d PDF
 dotnet build tests/MT0732.Tests.vbproj -nologo -v q
-RUNNER=$(ls ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe)
+RUNNER="$(dotnet nuget locals global-packages -l | sed "s/^global-packages: //")xunit.runner.console/2.9.3/tools/net48/xunit.console.exe"
 export MONO_IOMAP=all MONO_WINFORMS_XIM_STYLE=disabled
 # xunit を Xvfb と openbox の上で実行する（引数は xunit への追加の引数）
 xunit() {
