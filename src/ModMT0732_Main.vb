@@ -131,7 +131,11 @@ Public Module ModMT0732_Main
         gFrm集計明細 = New cls共通処理.frm集計明細
 
         Dim frmMain As New mFrmMT0732
+        'Mono の既定フォントは設計時（6 x 12）より大きく測られ、画面全体が拡大されるので設計の大きさに戻す
+        frmMain.Scale(New SizeF(6.0! / frmMain.CurrentAutoScaleDimensions.Width, 12.0! / frmMain.CurrentAutoScaleDimensions.Height))
         AddHandler frmMain.FormClosed, AddressOf subComboBox_幅戻し
+        AddHandler frmMain.cbo店舗From.KeyDown, AddressOf subComboBox_KeyDown
+        AddHandler frmMain.cbo店舗To.KeyDown, AddressOf subComboBox_KeyDown
         Application.Run(frmMain)
     End Sub
 
@@ -144,6 +148,14 @@ Public Module ModMT0732_Main
             .cbo店舗From.Width = 200
             .cbo店舗To.Width = 200
         End With
+    End Sub
+
+    '********************************************************************
+    '　Mono の ComboBox はフォームが処理したキーを内部の入力欄へも渡し、フォームの
+    '　KeyPreview が二度走る。ファンクションキーと Home は処理済みにして一度にする。
+    '********************************************************************
+    Private Sub subComboBox_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs)
+        If (e.KeyCode >= Keys.F1 And e.KeyCode <= Keys.F24) Or e.KeyCode = Keys.Home Then e.Handled = True
     End Sub
 #End Region
 

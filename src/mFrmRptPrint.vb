@@ -20,6 +20,16 @@ Public Class mFrmRptPrint
         Controls.Add(ppcPreview)
     End Sub
 
+    '********************************************************************
+    '　Mono は閉じた後に呼び出し元の画面のどの部品にもフォーカスを戻さないので、
+    '　Windows と同じく開く前にフォーカスのあった部品へ戻す
+    '********************************************************************
+    Public Shadows Function ShowDialog() As DialogResult
+        Dim ctlFocus As Control = If(Form.ActiveForm Is Nothing, Nothing, Form.ActiveForm.ActiveControl)
+        ShowDialog = MyBase.ShowDialog()
+        If ctlFocus IsNot Nothing Then ctlFocus.Focus()
+    End Function
+
     Private Sub mFrmRptPrint_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
         '画面イメージ読込（subScreenImage_Get と同じ場所）
         If gobjCommDB.gintSYS_TYPE = 0 Then

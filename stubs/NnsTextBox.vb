@@ -1,5 +1,6 @@
 '====================================================================
 ' スタブ: 共通ライブラリ NnsTextBox（入力チェック付きテキストボックス）の代替。
+' MinMax では数字と制御キーだけを受け付ける（マイナスは Nnsﾏｲﾅｽ、小数点は NnsDecimal のとき）。
 ' 離れるとき NnsExitCheck なら NnsMinValue～NnsMaxValue の範囲チェックを行い、
 ' 範囲外・数値以外は NnsMsg を表示して NnsErrValue を立て、フォーカスを戻す。
 ' このチェックはフォームの LostFocus 処理より先に行う（Validating）。Enter で次の項目へ移る。
@@ -48,6 +49,17 @@ Namespace NnsTextBox
                 End If
             End If
             MyBase.OnValidating(e)
+        End Sub
+
+        '********************************************************************
+        '　MinMax では数字と制御キー以外の文字を受け付けない
+        '********************************************************************
+        Protected Overrides Sub OnKeyPress(ByVal e As KeyPressEventArgs)
+            If NnsMode = USE_MODE.MinMax And Not ((e.KeyChar >= "0"c And e.KeyChar <= "9"c) Or Char.IsControl(e.KeyChar) Or
+                                                  (e.KeyChar = "-"c And Nnsﾏｲﾅｽ) Or (e.KeyChar = "."c And NnsDecimal > 0)) Then
+                e.Handled = True
+            End If
+            MyBase.OnKeyPress(e)
         End Sub
 
         '********************************************************************

@@ -39,8 +39,15 @@ Public Class 印刷テスト
         Dim intPDF As Integer = If(IO.Directory.Exists(strPDF), IO.Directory.GetFiles(strPDF).Length, 0)
         Using g As New 起動画面()
             検索と画面取込(g)
+            Assert.Equal("txt店舗From", g.値(Function() g.frm.ActiveControl.Name))
             g.キー("F6")
             g.待つ(Function() g.文("lblFP_MSG") = "データ印刷に成功しました。")
+            'フォーカスは From に戻り、画面取込みで文字が入らず、離れても例外にならない。続く F7 も効く
+            g.キー("Tab")
+            Assert.Equal("1", g.文("txt店舗From"))
+            g.キー("F7")
+            g.ダイアログ("DialogForm")
+            g.キー("Escape")
         End Using
         '仮想 PDF プリンターに 1 ページ届く
         For intI As Integer = 1 To 100

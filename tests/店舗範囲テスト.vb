@@ -38,14 +38,24 @@ Public Class 店舗範囲テスト
     End Sub
 
     <Fact>
-    Public Sub 数値でない入力は欄のメッセージを出しフォーカスを戻す()
+    Public Sub 数字以外は打っても入らず_貼り付けた数値でない値は欄のメッセージを出しフォーカスを戻す()
         Using g As New 起動画面()
-            g.打替("abc")
-            g.キー("Tab")
+            '5 桁までなので範囲外の数値は打てない。貼り付けた文字は範囲チェックで止まる
+            g.値(Function()
+                    Clipboard.SetText("a1")
+                    Return True
+                End Function)
+            g.キー("ctrl+a ctrl+v Tab")
             Assert.Equal("入力は 0-99999 です。", g.メッセージ())
             g.待つ(Function() フォーカス(g) = "txt店舗From")
-            Assert.Equal("abc", g.文("txt店舗From"))
-            g.打替("1")              '直さないと画面を閉じられない
+            Assert.Equal("a1", g.文("txt店舗From"))
+            g.打替("1")
+            g.キー("Tab")
+            g.打替("12")
+            g.入力("abc")
+            Assert.Equal("12", g.文("txt店舗To"))
+            g.キー("Tab")
+            g.待つ(Function() フォーカス(g) <> "txt店舗To")
         End Using
     End Sub
 

@@ -13,11 +13,16 @@ Public Class 検索テスト
     <Fact>
     Public Sub F12で範囲の全店舗を店舗毎の合計で表示する()
         Using g As New 起動画面()
-            g.範囲検索("1", "7")
+            'From、Enter、To、Enter でフォーカスはコンボへ移り、そこで F12
+            g.打替("1")
+            g.キー("Return")
+            g.打替("7")
+            g.キー("Return F12")
             Dim frm集計 As Form = g.ダイアログ("frm集計明細")
             Assert.Equal("店舗：1 ～ 7" & vbCrLf & "集計項目：31", g.文("lblCond", frm集計))
             g.キー("Return")
             g.待つ(Function() 行(g, 1) <> "")
+            Assert.False(g.ダイアログ有("frm集計明細"))      'F12 は一度だけ効く
             Assert.Equal(New String() {"1 北海道店 35", "2 青森店 10", "3 岩手店 0", "4 宮城店 0", "5 秋田店 1,550", "6 山形店 0", "7 福島店 8", ""},
                          Enumerable.Range(1, 8).Select(Function(i) 行(g, i)).ToArray())
             '在庫 0 はピンク／赤

@@ -17,6 +17,11 @@ Public Class 起動テスト
             '店舗範囲は初期値
             Assert.Equal("0", g.文("txt店舗From"))
             Assert.Equal("99999", g.文("txt店舗To"))
+            '設計の大きさで表示され、コンボの矢印は欄に重ならない
+            For Each strSide As String In {"From", "To"}
+                Dim txt As Control = g.部品("txt店舗" & strSide), cbo As Control = g.部品("cbo店舗" & strSide)
+                Assert.True(g.値(Function() cbo.Left >= txt.Right), strSide)
+            Next
         End Using
     End Sub
 
