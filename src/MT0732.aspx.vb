@@ -728,6 +728,7 @@ Partial Public Class mFrmMT0732
                 subScreenImage_Get()
                 gintPrintType = 1
                 frmPRINT.ShowDialog()
+                frmPRINT.Dispose()
                 frmPRINT = Nothing
             Case Is = 6
                 'データ印刷中です・・・      
@@ -743,6 +744,7 @@ Partial Public Class mFrmMT0732
                 subScreenImage_Get()
                 gintPrintType = 2
                 frmPRINT.ShowDialog()
+                frmPRINT.Dispose()
                 frmPRINT = Nothing
                 '
                 'データ印刷に成功ました 
@@ -768,6 +770,7 @@ Partial Public Class mFrmMT0732
                     subScreenImage_Get()
                     gintPrintType = 3
                     frmPRINT.ShowDialog()
+                    frmPRINT.Dispose()
                     frmPRINT = Nothing
                     With gobjCommDB
                         If .FncGET_MSG(29, 29) = True Then
@@ -830,6 +833,7 @@ Partial Public Class mFrmMT0732
             Else
                 bmap.Save("LOCALUSER\" & gobjCommDB.gstrUSER_ID & "\ScreenImage.bmp", System.Drawing.Imaging.ImageFormat.Bmp)
             End If
+            bmap.Dispose()
         End If
 
     End Sub

@@ -54,6 +54,12 @@ Public Class mFrmRptPrint
         End Select
     End Sub
 
+    '画面イメージと印刷ドキュメントはフォームの破棄時に解放
+    Private Sub mFrmRptPrint_Disposed(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Disposed
+        mbmpImage?.Dispose()
+        mdocPrint.Dispose()
+    End Sub
+
     '********************************************************************
     '　ページ印刷（用紙の余白内に縦横比を保って拡大縮小）
     '********************************************************************
