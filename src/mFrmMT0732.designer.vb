@@ -168,7 +168,7 @@ Partial Class mFrmMT0732
         Me.lbl店舗.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl店舗.Location = New System.Drawing.Point(12, 114)
         Me.lbl店舗.Name = "lbl店舗"
-        Me.lbl店舗.Size = New System.Drawing.Size(150, C_ダミー1)
+        Me.lbl店舗.Size = New System.Drawing.Size(150, 28)
         Me.lbl店舗.TabIndex = 0
         Me.lbl店舗.Text = "店舗:"
         Me.lbl店舗.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -196,7 +196,7 @@ Partial Class mFrmMT0732
         Me.lbl処理区分.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl処理区分.Location = New System.Drawing.Point(4, 60)
         Me.lbl処理区分.Name = "lbl処理区分"
-        Me.lbl処理区分.Size = New System.Drawing.Size(253, C_ダミー1)
+        Me.lbl処理区分.Size = New System.Drawing.Size(253, 28)
         Me.lbl処理区分.TabIndex = 0
         Me.lbl処理区分.TextAlign = System.Drawing.ContentAlignment.BottomLeft
         '
@@ -223,7 +223,7 @@ Partial Class mFrmMT0732
         Me.txt店舗From.NnsOnlyChar = ""
         Me.txt店舗From.NnsSelAll = True
         Me.txt店舗From.Nnsﾏｲﾅｽ = False
-        Me.txt店舗From.Size = New System.Drawing.Size(183, C_ダミー1)
+        Me.txt店舗From.Size = New System.Drawing.Size(183, 28)
         Me.txt店舗From.TabIndex = 4
         Me.txt店舗From.Tag = "5"
         Me.txt店舗From.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -252,7 +252,7 @@ Partial Class mFrmMT0732
         Me.txt店舗To.NnsOnlyChar = ""
         Me.txt店舗To.NnsSelAll = True
         Me.txt店舗To.Nnsﾏｲﾅｽ = False
-        Me.txt店舗To.Size = New System.Drawing.Size(183, C_ダミー1)
+        Me.txt店舗To.Size = New System.Drawing.Size(183, 28)
         Me.txt店舗To.TabIndex = 76
         Me.txt店舗To.Tag = "6"
         Me.txt店舗To.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -266,7 +266,7 @@ Partial Class mFrmMT0732
         Me.lbl店舗から.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl店舗から.Location = New System.Drawing.Point(436, 109)
         Me.lbl店舗から.Name = "lbl店舗から"
-        Me.lbl店舗から.Size = New System.Drawing.Size(C_ダミー3, C_ダミー1)
+        Me.lbl店舗から.Size = New System.Drawing.Size(30, 28)
         Me.lbl店舗から.TabIndex = 87
         Me.lbl店舗から.Text = "～"
         Me.lbl店舗から.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -280,9 +280,9 @@ Partial Class mFrmMT0732
         Me.lbl店舗NmFrom.Enabled = False
         Me.lbl店舗NmFrom.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl店舗NmFrom.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.lbl店舗NmFrom.Location = New System.Drawing.Point(168, C_CalendarWidth)
+        Me.lbl店舗NmFrom.Location = New System.Drawing.Point(168, 136)
         Me.lbl店舗NmFrom.Name = "lbl店舗NmFrom"
-        Me.lbl店舗NmFrom.Size = New System.Drawing.Size(202, C_ダミー1)
+        Me.lbl店舗NmFrom.Size = New System.Drawing.Size(202, 28)
         Me.lbl店舗NmFrom.TabIndex = 150
         Me.lbl店舗NmFrom.Text = "test1"
         Me.lbl店舗NmFrom.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -296,9 +296,9 @@ Partial Class mFrmMT0732
         Me.lbl店舗NmTo.Enabled = False
         Me.lbl店舗NmTo.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl店舗NmTo.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.lbl店舗NmTo.Location = New System.Drawing.Point(524, C_CalendarWidth)
+        Me.lbl店舗NmTo.Location = New System.Drawing.Point(524, 136)
         Me.lbl店舗NmTo.Name = "lbl店舗NmTo"
-        Me.lbl店舗NmTo.Size = New System.Drawing.Size(202, C_ダミー1)
+        Me.lbl店舗NmTo.Size = New System.Drawing.Size(202, 28)
         Me.lbl店舗NmTo.TabIndex = 160
         Me.lbl店舗NmTo.Text = "test1"
         Me.lbl店舗NmTo.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -311,7 +311,7 @@ Partial Class mFrmMT0732
         Me.lbl店舗Note.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl店舗Note.Location = New System.Drawing.Point(168, 133)
         Me.lbl店舗Note.Name = "lbl店舗Note"
-        Me.lbl店舗Note.Size = New System.Drawing.Size(730, C_レジ番号)
+        Me.lbl店舗Note.Size = New System.Drawing.Size(730, 15)
         Me.lbl店舗Note.TabIndex = 170
         Me.lbl店舗Note.Text = "note"
         Me.lbl店舗Note.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -325,7 +325,7 @@ Partial Class mFrmMT0732
         Me.cbo店舗To.IntegralHeight = False
         Me.cbo店舗To.Location = New System.Drawing.Point(700, 104)
         Me.cbo店舗To.Name = "cbo店舗To"
-        Me.cbo店舗To.Size = New System.Drawing.Size(20, C_ダミー1)
+        Me.cbo店舗To.Size = New System.Drawing.Size(20, 28)
         Me.cbo店舗To.TabIndex = 283
         Me.cbo店舗To.Visible = False
         '
@@ -337,7 +337,7 @@ Partial Class mFrmMT0732
         Me.cbo店舗From.IntegralHeight = False
         Me.cbo店舗From.Location = New System.Drawing.Point(352, 108)
         Me.cbo店舗From.Name = "cbo店舗From"
-        Me.cbo店舗From.Size = New System.Drawing.Size(20, C_ダミー1)
+        Me.cbo店舗From.Size = New System.Drawing.Size(20, 28)
         Me.cbo店舗From.TabIndex = 270
         Me.cbo店舗From.Visible = False
         '
@@ -555,8 +555,8 @@ Partial Class mFrmMT0732
         Me.txtKOSU_30.Font = New System.Drawing.Font("ＭＳ ゴシック", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txtKOSU_30.Location = New System.Drawing.Point(572, 392)
         Me.txtKOSU_30.Name = "txtKOSU_30"
-        Me.txtKOSU_30.Size = New System.Drawing.Size(76, C_移動先店舗)
-        Me.txtKOSU_30.TabIndex = C_ComboBoxX_From
+        Me.txtKOSU_30.Size = New System.Drawing.Size(76, 23)
+        Me.txtKOSU_30.TabIndex = 373
         Me.txtKOSU_30.Text = " "
         Me.txtKOSU_30.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         Me.txtKOSU_30.Visible = False
@@ -570,7 +570,7 @@ Partial Class mFrmMT0732
         Me.lblNAME_30.ForeColor = System.Drawing.SystemColors.ControlText
         Me.lblNAME_30.Location = New System.Drawing.Point(400, 392)
         Me.lblNAME_30.Name = "lblNAME_30"
-        Me.lblNAME_30.Size = New System.Drawing.Size(172, C_移動先店舗)
+        Me.lblNAME_30.Size = New System.Drawing.Size(172, 23)
         Me.lblNAME_30.TabIndex = 372
         Me.lblNAME_30.Text = " "
         Me.lblNAME_30.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -581,7 +581,7 @@ Partial Class mFrmMT0732
         Me.txtTENPO_30.Font = New System.Drawing.Font("ＭＳ ゴシック", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txtTENPO_30.Location = New System.Drawing.Point(348, 392)
         Me.txtTENPO_30.Name = "txtTENPO_30"
-        Me.txtTENPO_30.Size = New System.Drawing.Size(52, C_移動先店舗)
+        Me.txtTENPO_30.Size = New System.Drawing.Size(52, 23)
         Me.txtTENPO_30.TabIndex = 371
         Me.txtTENPO_30.Text = " "
         Me.txtTENPO_30.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -592,7 +592,7 @@ Partial Class mFrmMT0732
         Me.txtKOSU_29.Font = New System.Drawing.Font("ＭＳ ゴシック", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txtKOSU_29.Location = New System.Drawing.Point(572, 368)
         Me.txtKOSU_29.Name = "txtKOSU_29"
-        Me.txtKOSU_29.Size = New System.Drawing.Size(76, C_移動先店舗)
+        Me.txtKOSU_29.Size = New System.Drawing.Size(76, 23)
         Me.txtKOSU_29.TabIndex = 370
         Me.txtKOSU_29.Text = " "
         Me.txtKOSU_29.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -607,7 +607,7 @@ Partial Class mFrmMT0732
         Me.lblNAME_29.ForeColor = System.Drawing.SystemColors.ControlText
         Me.lblNAME_29.Location = New System.Drawing.Point(400, 368)
         Me.lblNAME_29.Name = "lblNAME_29"
-        Me.lblNAME_29.Size = New System.Drawing.Size(172, C_移動先店舗)
+        Me.lblNAME_29.Size = New System.Drawing.Size(172, 23)
         Me.lblNAME_29.TabIndex = 369
         Me.lblNAME_29.Text = " "
         Me.lblNAME_29.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -618,7 +618,7 @@ Partial Class mFrmMT0732
         Me.txtTENPO_29.Font = New System.Drawing.Font("ＭＳ ゴシック", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txtTENPO_29.Location = New System.Drawing.Point(348, 368)
         Me.txtTENPO_29.Name = "txtTENPO_29"
-        Me.txtTENPO_29.Size = New System.Drawing.Size(52, C_移動先店舗)
+        Me.txtTENPO_29.Size = New System.Drawing.Size(52, 23)
         Me.txtTENPO_29.TabIndex = 368
         Me.txtTENPO_29.Text = " "
         Me.txtTENPO_29.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -629,7 +629,7 @@ Partial Class mFrmMT0732
         Me.txtKOSU_28.Font = New System.Drawing.Font("ＭＳ ゴシック", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txtKOSU_28.Location = New System.Drawing.Point(572, 344)
         Me.txtKOSU_28.Name = "txtKOSU_28"
-        Me.txtKOSU_28.Size = New System.Drawing.Size(76, C_移動先店舗)
+        Me.txtKOSU_28.Size = New System.Drawing.Size(76, 23)
         Me.txtKOSU_28.TabIndex = 367
         Me.txtKOSU_28.Text = " "
         Me.txtKOSU_28.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -644,7 +644,7 @@ Partial Class mFrmMT0732
         Me.lblNAME_28.ForeColor = System.Drawing.SystemColors.ControlText
         Me.lblNAME_28.Location = New System.Drawing.Point(400, 344)
         Me.lblNAME_28.Name = "lblNAME_28"
-        Me.lblNAME_28.Size = New System.Drawing.Size(172, C_移動先店舗)
+        Me.lblNAME_28.Size = New System.Drawing.Size(172, 23)
         Me.lblNAME_28.TabIndex = 366
         Me.lblNAME_28.Text = " "
         Me.lblNAME_28.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -655,7 +655,7 @@ Partial Class mFrmMT0732
         Me.txtTENPO_28.Font = New System.Drawing.Font("ＭＳ ゴシック", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txtTENPO_28.Location = New System.Drawing.Point(348, 344)
         Me.txtTENPO_28.Name = "txtTENPO_28"
-        Me.txtTENPO_28.Size = New System.Drawing.Size(52, C_移動先店舗)
+        Me.txtTENPO_28.Size = New System.Drawing.Size(52, 23)
         Me.txtTENPO_28.TabIndex = 365
         Me.txtTENPO_28.Text = " "
         Me.txtTENPO_28.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -666,7 +666,7 @@ Partial Class mFrmMT0732
         Me.txtKOSU_27.Font = New System.Drawing.Font("ＭＳ ゴシック", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txtKOSU_27.Location = New System.Drawing.Point(572, 320)
         Me.txtKOSU_27.Name = "txtKOSU_27"
-        Me.txtKOSU_27.Size = New System.Drawing.Size(76, C_移動先店舗)
+        Me.txtKOSU_27.Size = New System.Drawing.Size(76, 23)
         Me.txtKOSU_27.TabIndex = 364
         Me.txtKOSU_27.Text = " "
         Me.txtKOSU_27.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -681,7 +681,7 @@ Partial Class mFrmMT0732
         Me.lblNAME_27.ForeColor = System.Drawing.SystemColors.ControlText
         Me.lblNAME_27.Location = New System.Drawing.Point(400, 320)
         Me.lblNAME_27.Name = "lblNAME_27"
-        Me.lblNAME_27.Size = New System.Drawing.Size(172, C_移動先店舗)
+        Me.lblNAME_27.Size = New System.Drawing.Size(172, 23)
         Me.lblNAME_27.TabIndex = 363
         Me.lblNAME_27.Text = " "
         Me.lblNAME_27.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -692,7 +692,7 @@ Partial Class mFrmMT0732
         Me.txtTENPO_27.Font = New System.Drawing.Font("ＭＳ ゴシック", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txtTENPO_27.Location = New System.Drawing.Point(348, 320)
         Me.txtTENPO_27.Name = "txtTENPO_27"
-        Me.txtTENPO_27.Size = New System.Drawing.Size(52, C_移動先店舗)
+        Me.txtTENPO_27.Size = New System.Drawing.Size(52, 23)
         Me.txtTENPO_27.TabIndex = 362
         Me.txtTENPO_27.Text = " "
         Me.txtTENPO_27.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -703,7 +703,7 @@ Partial Class mFrmMT0732
         Me.txtKOSU_26.Font = New System.Drawing.Font("ＭＳ ゴシック", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txtKOSU_26.Location = New System.Drawing.Point(572, 296)
         Me.txtKOSU_26.Name = "txtKOSU_26"
-        Me.txtKOSU_26.Size = New System.Drawing.Size(76, C_移動先店舗)
+        Me.txtKOSU_26.Size = New System.Drawing.Size(76, 23)
         Me.txtKOSU_26.TabIndex = 361
         Me.txtKOSU_26.Text = " "
         Me.txtKOSU_26.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -718,7 +718,7 @@ Partial Class mFrmMT0732
         Me.lblNAME_26.ForeColor = System.Drawing.SystemColors.ControlText
         Me.lblNAME_26.Location = New System.Drawing.Point(400, 296)
         Me.lblNAME_26.Name = "lblNAME_26"
-        Me.lblNAME_26.Size = New System.Drawing.Size(172, C_移動先店舗)
+        Me.lblNAME_26.Size = New System.Drawing.Size(172, 23)
         Me.lblNAME_26.TabIndex = 360
         Me.lblNAME_26.Text = " "
         Me.lblNAME_26.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -729,7 +729,7 @@ Partial Class mFrmMT0732
         Me.txtTENPO_26.Font = New System.Drawing.Font("ＭＳ ゴシック", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txtTENPO_26.Location = New System.Drawing.Point(348, 296)
         Me.txtTENPO_26.Name = "txtTENPO_26"
-        Me.txtTENPO_26.Size = New System.Drawing.Size(52, C_移動先店舗)
+        Me.txtTENPO_26.Size = New System.Drawing.Size(52, 23)
         Me.txtTENPO_26.TabIndex = 359
         Me.txtTENPO_26.Text = " "
         Me.txtTENPO_26.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -740,7 +740,7 @@ Partial Class mFrmMT0732
         Me.txtKOSU_25.Font = New System.Drawing.Font("ＭＳ ゴシック", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txtKOSU_25.Location = New System.Drawing.Point(572, 272)
         Me.txtKOSU_25.Name = "txtKOSU_25"
-        Me.txtKOSU_25.Size = New System.Drawing.Size(76, C_移動先店舗)
+        Me.txtKOSU_25.Size = New System.Drawing.Size(76, 23)
         Me.txtKOSU_25.TabIndex = 358
         Me.txtKOSU_25.Text = " "
         Me.txtKOSU_25.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -755,7 +755,7 @@ Partial Class mFrmMT0732
         Me.lblNAME_25.ForeColor = System.Drawing.SystemColors.ControlText
         Me.lblNAME_25.Location = New System.Drawing.Point(400, 272)
         Me.lblNAME_25.Name = "lblNAME_25"
-        Me.lblNAME_25.Size = New System.Drawing.Size(172, C_移動先店舗)
+        Me.lblNAME_25.Size = New System.Drawing.Size(172, 23)
         Me.lblNAME_25.TabIndex = 357
         Me.lblNAME_25.Text = " "
         Me.lblNAME_25.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -766,7 +766,7 @@ Partial Class mFrmMT0732
         Me.txtTENPO_25.Font = New System.Drawing.Font("ＭＳ ゴシック", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txtTENPO_25.Location = New System.Drawing.Point(348, 272)
         Me.txtTENPO_25.Name = "txtTENPO_25"
-        Me.txtTENPO_25.Size = New System.Drawing.Size(52, C_移動先店舗)
+        Me.txtTENPO_25.Size = New System.Drawing.Size(52, 23)
         Me.txtTENPO_25.TabIndex = 356
         Me.txtTENPO_25.Text = " "
         Me.txtTENPO_25.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -777,8 +777,8 @@ Partial Class mFrmMT0732
         Me.txtKOSU_24.Font = New System.Drawing.Font("ＭＳ ゴシック", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txtKOSU_24.Location = New System.Drawing.Point(572, 248)
         Me.txtKOSU_24.Name = "txtKOSU_24"
-        Me.txtKOSU_24.Size = New System.Drawing.Size(76, C_移動先店舗)
-        Me.txtKOSU_24.TabIndex = C_Left_B
+        Me.txtKOSU_24.Size = New System.Drawing.Size(76, 23)
+        Me.txtKOSU_24.TabIndex = 355
         Me.txtKOSU_24.Text = " "
         Me.txtKOSU_24.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         Me.txtKOSU_24.Visible = False
@@ -792,7 +792,7 @@ Partial Class mFrmMT0732
         Me.lblNAME_24.ForeColor = System.Drawing.SystemColors.ControlText
         Me.lblNAME_24.Location = New System.Drawing.Point(400, 248)
         Me.lblNAME_24.Name = "lblNAME_24"
-        Me.lblNAME_24.Size = New System.Drawing.Size(172, C_移動先店舗)
+        Me.lblNAME_24.Size = New System.Drawing.Size(172, 23)
         Me.lblNAME_24.TabIndex = 354
         Me.lblNAME_24.Text = " "
         Me.lblNAME_24.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -803,7 +803,7 @@ Partial Class mFrmMT0732
         Me.txtTENPO_24.Font = New System.Drawing.Font("ＭＳ ゴシック", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txtTENPO_24.Location = New System.Drawing.Point(348, 248)
         Me.txtTENPO_24.Name = "txtTENPO_24"
-        Me.txtTENPO_24.Size = New System.Drawing.Size(52, C_移動先店舗)
+        Me.txtTENPO_24.Size = New System.Drawing.Size(52, 23)
         Me.txtTENPO_24.TabIndex = 353
         Me.txtTENPO_24.Text = " "
         Me.txtTENPO_24.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -814,7 +814,7 @@ Partial Class mFrmMT0732
         Me.txtKOSU_23.Font = New System.Drawing.Font("ＭＳ ゴシック", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txtKOSU_23.Location = New System.Drawing.Point(572, 224)
         Me.txtKOSU_23.Name = "txtKOSU_23"
-        Me.txtKOSU_23.Size = New System.Drawing.Size(76, C_移動先店舗)
+        Me.txtKOSU_23.Size = New System.Drawing.Size(76, 23)
         Me.txtKOSU_23.TabIndex = 352
         Me.txtKOSU_23.Text = " "
         Me.txtKOSU_23.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -829,7 +829,7 @@ Partial Class mFrmMT0732
         Me.lblNAME_23.ForeColor = System.Drawing.SystemColors.ControlText
         Me.lblNAME_23.Location = New System.Drawing.Point(400, 224)
         Me.lblNAME_23.Name = "lblNAME_23"
-        Me.lblNAME_23.Size = New System.Drawing.Size(172, C_移動先店舗)
+        Me.lblNAME_23.Size = New System.Drawing.Size(172, 23)
         Me.lblNAME_23.TabIndex = 351
         Me.lblNAME_23.Text = " "
         Me.lblNAME_23.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -840,7 +840,7 @@ Partial Class mFrmMT0732
         Me.txtTENPO_23.Font = New System.Drawing.Font("ＭＳ ゴシック", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txtTENPO_23.Location = New System.Drawing.Point(348, 224)
         Me.txtTENPO_23.Name = "txtTENPO_23"
-        Me.txtTENPO_23.Size = New System.Drawing.Size(52, C_移動先店舗)
+        Me.txtTENPO_23.Size = New System.Drawing.Size(52, 23)
         Me.txtTENPO_23.TabIndex = 350
         Me.txtTENPO_23.Text = " "
         Me.txtTENPO_23.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -849,9 +849,9 @@ Partial Class mFrmMT0732
         'txtKOSU_22
         '
         Me.txtKOSU_22.Font = New System.Drawing.Font("ＭＳ ゴシック", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.txtKOSU_22.Location = New System.Drawing.Point(572, C_ComboBoxWidth)
+        Me.txtKOSU_22.Location = New System.Drawing.Point(572, 200)
         Me.txtKOSU_22.Name = "txtKOSU_22"
-        Me.txtKOSU_22.Size = New System.Drawing.Size(76, C_移動先店舗)
+        Me.txtKOSU_22.Size = New System.Drawing.Size(76, 23)
         Me.txtKOSU_22.TabIndex = 349
         Me.txtKOSU_22.Text = " "
         Me.txtKOSU_22.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -864,9 +864,9 @@ Partial Class mFrmMT0732
         Me.lblNAME_22.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.lblNAME_22.Font = New System.Drawing.Font("ＭＳ ゴシック", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lblNAME_22.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.lblNAME_22.Location = New System.Drawing.Point(400, C_ComboBoxWidth)
+        Me.lblNAME_22.Location = New System.Drawing.Point(400, 200)
         Me.lblNAME_22.Name = "lblNAME_22"
-        Me.lblNAME_22.Size = New System.Drawing.Size(172, C_移動先店舗)
+        Me.lblNAME_22.Size = New System.Drawing.Size(172, 23)
         Me.lblNAME_22.TabIndex = 348
         Me.lblNAME_22.Text = " "
         Me.lblNAME_22.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -875,9 +875,9 @@ Partial Class mFrmMT0732
         'txtTENPO_22
         '
         Me.txtTENPO_22.Font = New System.Drawing.Font("ＭＳ ゴシック", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.txtTENPO_22.Location = New System.Drawing.Point(348, C_ComboBoxWidth)
+        Me.txtTENPO_22.Location = New System.Drawing.Point(348, 200)
         Me.txtTENPO_22.Name = "txtTENPO_22"
-        Me.txtTENPO_22.Size = New System.Drawing.Size(52, C_移動先店舗)
+        Me.txtTENPO_22.Size = New System.Drawing.Size(52, 23)
         Me.txtTENPO_22.TabIndex = 347
         Me.txtTENPO_22.Text = " "
         Me.txtTENPO_22.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -888,7 +888,7 @@ Partial Class mFrmMT0732
         Me.txtKOSU_21.Font = New System.Drawing.Font("ＭＳ ゴシック", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txtKOSU_21.Location = New System.Drawing.Point(572, 176)
         Me.txtKOSU_21.Name = "txtKOSU_21"
-        Me.txtKOSU_21.Size = New System.Drawing.Size(76, C_移動先店舗)
+        Me.txtKOSU_21.Size = New System.Drawing.Size(76, 23)
         Me.txtKOSU_21.TabIndex = 346
         Me.txtKOSU_21.Text = " "
         Me.txtKOSU_21.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -903,7 +903,7 @@ Partial Class mFrmMT0732
         Me.lblNAME_21.ForeColor = System.Drawing.SystemColors.ControlText
         Me.lblNAME_21.Location = New System.Drawing.Point(400, 176)
         Me.lblNAME_21.Name = "lblNAME_21"
-        Me.lblNAME_21.Size = New System.Drawing.Size(172, C_移動先店舗)
+        Me.lblNAME_21.Size = New System.Drawing.Size(172, 23)
         Me.lblNAME_21.TabIndex = 345
         Me.lblNAME_21.Text = " "
         Me.lblNAME_21.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -914,7 +914,7 @@ Partial Class mFrmMT0732
         Me.txtTENPO_21.Font = New System.Drawing.Font("ＭＳ ゴシック", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txtTENPO_21.Location = New System.Drawing.Point(348, 176)
         Me.txtTENPO_21.Name = "txtTENPO_21"
-        Me.txtTENPO_21.Size = New System.Drawing.Size(52, C_移動先店舗)
+        Me.txtTENPO_21.Size = New System.Drawing.Size(52, 23)
         Me.txtTENPO_21.TabIndex = 344
         Me.txtTENPO_21.Text = " "
         Me.txtTENPO_21.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -923,9 +923,9 @@ Partial Class mFrmMT0732
         'txtKOSU_20
         '
         Me.txtKOSU_20.Font = New System.Drawing.Font("ＭＳ ゴシック", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.txtKOSU_20.Location = New System.Drawing.Point(572, C_Left_A)
+        Me.txtKOSU_20.Location = New System.Drawing.Point(572, 152)
         Me.txtKOSU_20.Name = "txtKOSU_20"
-        Me.txtKOSU_20.Size = New System.Drawing.Size(76, C_移動先店舗)
+        Me.txtKOSU_20.Size = New System.Drawing.Size(76, 23)
         Me.txtKOSU_20.TabIndex = 343
         Me.txtKOSU_20.Text = " "
         Me.txtKOSU_20.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -938,9 +938,9 @@ Partial Class mFrmMT0732
         Me.lblNAME_20.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.lblNAME_20.Font = New System.Drawing.Font("ＭＳ ゴシック", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lblNAME_20.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.lblNAME_20.Location = New System.Drawing.Point(400, C_Left_A)
+        Me.lblNAME_20.Location = New System.Drawing.Point(400, 152)
         Me.lblNAME_20.Name = "lblNAME_20"
-        Me.lblNAME_20.Size = New System.Drawing.Size(172, C_移動先店舗)
+        Me.lblNAME_20.Size = New System.Drawing.Size(172, 23)
         Me.lblNAME_20.TabIndex = 342
         Me.lblNAME_20.Text = " "
         Me.lblNAME_20.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -949,9 +949,9 @@ Partial Class mFrmMT0732
         'txtTENPO_20
         '
         Me.txtTENPO_20.Font = New System.Drawing.Font("ＭＳ ゴシック", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.txtTENPO_20.Location = New System.Drawing.Point(348, C_Left_A)
+        Me.txtTENPO_20.Location = New System.Drawing.Point(348, 152)
         Me.txtTENPO_20.Name = "txtTENPO_20"
-        Me.txtTENPO_20.Size = New System.Drawing.Size(52, C_移動先店舗)
+        Me.txtTENPO_20.Size = New System.Drawing.Size(52, 23)
         Me.txtTENPO_20.TabIndex = 341
         Me.txtTENPO_20.Text = " "
         Me.txtTENPO_20.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -962,7 +962,7 @@ Partial Class mFrmMT0732
         Me.txtKOSU_19.Font = New System.Drawing.Font("ＭＳ ゴシック", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txtKOSU_19.Location = New System.Drawing.Point(572, 128)
         Me.txtKOSU_19.Name = "txtKOSU_19"
-        Me.txtKOSU_19.Size = New System.Drawing.Size(76, C_移動先店舗)
+        Me.txtKOSU_19.Size = New System.Drawing.Size(76, 23)
         Me.txtKOSU_19.TabIndex = 340
         Me.txtKOSU_19.Text = " "
         Me.txtKOSU_19.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -977,7 +977,7 @@ Partial Class mFrmMT0732
         Me.lblNAME_19.ForeColor = System.Drawing.SystemColors.ControlText
         Me.lblNAME_19.Location = New System.Drawing.Point(400, 128)
         Me.lblNAME_19.Name = "lblNAME_19"
-        Me.lblNAME_19.Size = New System.Drawing.Size(172, C_移動先店舗)
+        Me.lblNAME_19.Size = New System.Drawing.Size(172, 23)
         Me.lblNAME_19.TabIndex = 339
         Me.lblNAME_19.Text = " "
         Me.lblNAME_19.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -988,7 +988,7 @@ Partial Class mFrmMT0732
         Me.txtTENPO_19.Font = New System.Drawing.Font("ＭＳ ゴシック", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txtTENPO_19.Location = New System.Drawing.Point(348, 128)
         Me.txtTENPO_19.Name = "txtTENPO_19"
-        Me.txtTENPO_19.Size = New System.Drawing.Size(52, C_移動先店舗)
+        Me.txtTENPO_19.Size = New System.Drawing.Size(52, 23)
         Me.txtTENPO_19.TabIndex = 338
         Me.txtTENPO_19.Text = " "
         Me.txtTENPO_19.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -999,7 +999,7 @@ Partial Class mFrmMT0732
         Me.txtKOSU_18.Font = New System.Drawing.Font("ＭＳ ゴシック", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txtKOSU_18.Location = New System.Drawing.Point(572, 104)
         Me.txtKOSU_18.Name = "txtKOSU_18"
-        Me.txtKOSU_18.Size = New System.Drawing.Size(76, C_移動先店舗)
+        Me.txtKOSU_18.Size = New System.Drawing.Size(76, 23)
         Me.txtKOSU_18.TabIndex = 337
         Me.txtKOSU_18.Text = " "
         Me.txtKOSU_18.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -1014,7 +1014,7 @@ Partial Class mFrmMT0732
         Me.lblNAME_18.ForeColor = System.Drawing.SystemColors.ControlText
         Me.lblNAME_18.Location = New System.Drawing.Point(400, 104)
         Me.lblNAME_18.Name = "lblNAME_18"
-        Me.lblNAME_18.Size = New System.Drawing.Size(172, C_移動先店舗)
+        Me.lblNAME_18.Size = New System.Drawing.Size(172, 23)
         Me.lblNAME_18.TabIndex = 336
         Me.lblNAME_18.Text = " "
         Me.lblNAME_18.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -1025,8 +1025,8 @@ Partial Class mFrmMT0732
         Me.txtTENPO_18.Font = New System.Drawing.Font("ＭＳ ゴシック", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txtTENPO_18.Location = New System.Drawing.Point(348, 104)
         Me.txtTENPO_18.Name = "txtTENPO_18"
-        Me.txtTENPO_18.Size = New System.Drawing.Size(52, C_移動先店舗)
-        Me.txtTENPO_18.TabIndex = C_Left_E
+        Me.txtTENPO_18.Size = New System.Drawing.Size(52, 23)
+        Me.txtTENPO_18.TabIndex = 335
         Me.txtTENPO_18.Text = " "
         Me.txtTENPO_18.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         Me.txtTENPO_18.Visible = False
@@ -1036,7 +1036,7 @@ Partial Class mFrmMT0732
         Me.txtKOSU_17.Font = New System.Drawing.Font("ＭＳ ゴシック", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txtKOSU_17.Location = New System.Drawing.Point(572, 80)
         Me.txtKOSU_17.Name = "txtKOSU_17"
-        Me.txtKOSU_17.Size = New System.Drawing.Size(76, C_移動先店舗)
+        Me.txtKOSU_17.Size = New System.Drawing.Size(76, 23)
         Me.txtKOSU_17.TabIndex = 334
         Me.txtKOSU_17.Text = " "
         Me.txtKOSU_17.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -1051,7 +1051,7 @@ Partial Class mFrmMT0732
         Me.lblNAME_17.ForeColor = System.Drawing.SystemColors.ControlText
         Me.lblNAME_17.Location = New System.Drawing.Point(400, 80)
         Me.lblNAME_17.Name = "lblNAME_17"
-        Me.lblNAME_17.Size = New System.Drawing.Size(172, C_移動先店舗)
+        Me.lblNAME_17.Size = New System.Drawing.Size(172, 23)
         Me.lblNAME_17.TabIndex = 333
         Me.lblNAME_17.Text = " "
         Me.lblNAME_17.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -1062,7 +1062,7 @@ Partial Class mFrmMT0732
         Me.txtTENPO_17.Font = New System.Drawing.Font("ＭＳ ゴシック", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txtTENPO_17.Location = New System.Drawing.Point(348, 80)
         Me.txtTENPO_17.Name = "txtTENPO_17"
-        Me.txtTENPO_17.Size = New System.Drawing.Size(52, C_移動先店舗)
+        Me.txtTENPO_17.Size = New System.Drawing.Size(52, 23)
         Me.txtTENPO_17.TabIndex = 332
         Me.txtTENPO_17.Text = " "
         Me.txtTENPO_17.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -1074,7 +1074,7 @@ Partial Class mFrmMT0732
         Me.txtKOSU_16.ForeColor = System.Drawing.Color.Black
         Me.txtKOSU_16.Location = New System.Drawing.Point(572, 56)
         Me.txtKOSU_16.Name = "txtKOSU_16"
-        Me.txtKOSU_16.Size = New System.Drawing.Size(76, C_移動先店舗)
+        Me.txtKOSU_16.Size = New System.Drawing.Size(76, 23)
         Me.txtKOSU_16.TabIndex = 331
         Me.txtKOSU_16.Text = " "
         Me.txtKOSU_16.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -1089,7 +1089,7 @@ Partial Class mFrmMT0732
         Me.lblNAME_16.ForeColor = System.Drawing.SystemColors.ControlText
         Me.lblNAME_16.Location = New System.Drawing.Point(400, 56)
         Me.lblNAME_16.Name = "lblNAME_16"
-        Me.lblNAME_16.Size = New System.Drawing.Size(172, C_移動先店舗)
+        Me.lblNAME_16.Size = New System.Drawing.Size(172, 23)
         Me.lblNAME_16.TabIndex = 330
         Me.lblNAME_16.Text = " "
         Me.lblNAME_16.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -1100,7 +1100,7 @@ Partial Class mFrmMT0732
         Me.txtTENPO_16.Font = New System.Drawing.Font("ＭＳ ゴシック", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txtTENPO_16.Location = New System.Drawing.Point(348, 56)
         Me.txtTENPO_16.Name = "txtTENPO_16"
-        Me.txtTENPO_16.Size = New System.Drawing.Size(52, C_移動先店舗)
+        Me.txtTENPO_16.Size = New System.Drawing.Size(52, 23)
         Me.txtTENPO_16.TabIndex = 329
         Me.txtTENPO_16.Text = " "
         Me.txtTENPO_16.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -1111,7 +1111,7 @@ Partial Class mFrmMT0732
         Me.txtKOSU_15.Font = New System.Drawing.Font("ＭＳ ゴシック", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txtKOSU_15.Location = New System.Drawing.Point(244, 392)
         Me.txtKOSU_15.Name = "txtKOSU_15"
-        Me.txtKOSU_15.Size = New System.Drawing.Size(76, C_移動先店舗)
+        Me.txtKOSU_15.Size = New System.Drawing.Size(76, 23)
         Me.txtKOSU_15.TabIndex = 328
         Me.txtKOSU_15.Text = " "
         Me.txtKOSU_15.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -1126,7 +1126,7 @@ Partial Class mFrmMT0732
         Me.lblNAME_15.ForeColor = System.Drawing.SystemColors.ControlText
         Me.lblNAME_15.Location = New System.Drawing.Point(72, 392)
         Me.lblNAME_15.Name = "lblNAME_15"
-        Me.lblNAME_15.Size = New System.Drawing.Size(172, C_移動先店舗)
+        Me.lblNAME_15.Size = New System.Drawing.Size(172, 23)
         Me.lblNAME_15.TabIndex = 327
         Me.lblNAME_15.Text = " "
         Me.lblNAME_15.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -1137,7 +1137,7 @@ Partial Class mFrmMT0732
         Me.txtTENPO_15.Font = New System.Drawing.Font("ＭＳ ゴシック", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txtTENPO_15.Location = New System.Drawing.Point(20, 392)
         Me.txtTENPO_15.Name = "txtTENPO_15"
-        Me.txtTENPO_15.Size = New System.Drawing.Size(52, C_移動先店舗)
+        Me.txtTENPO_15.Size = New System.Drawing.Size(52, 23)
         Me.txtTENPO_15.TabIndex = 326
         Me.txtTENPO_15.Text = " "
         Me.txtTENPO_15.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -1148,7 +1148,7 @@ Partial Class mFrmMT0732
         Me.txtKOSU_14.Font = New System.Drawing.Font("ＭＳ ゴシック", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txtKOSU_14.Location = New System.Drawing.Point(244, 368)
         Me.txtKOSU_14.Name = "txtKOSU_14"
-        Me.txtKOSU_14.Size = New System.Drawing.Size(76, C_移動先店舗)
+        Me.txtKOSU_14.Size = New System.Drawing.Size(76, 23)
         Me.txtKOSU_14.TabIndex = 325
         Me.txtKOSU_14.Text = " "
         Me.txtKOSU_14.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -1163,7 +1163,7 @@ Partial Class mFrmMT0732
         Me.lblNAME_14.ForeColor = System.Drawing.SystemColors.ControlText
         Me.lblNAME_14.Location = New System.Drawing.Point(72, 368)
         Me.lblNAME_14.Name = "lblNAME_14"
-        Me.lblNAME_14.Size = New System.Drawing.Size(172, C_移動先店舗)
+        Me.lblNAME_14.Size = New System.Drawing.Size(172, 23)
         Me.lblNAME_14.TabIndex = 324
         Me.lblNAME_14.Text = " "
         Me.lblNAME_14.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -1174,7 +1174,7 @@ Partial Class mFrmMT0732
         Me.txtTENPO_14.Font = New System.Drawing.Font("ＭＳ ゴシック", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txtTENPO_14.Location = New System.Drawing.Point(20, 368)
         Me.txtTENPO_14.Name = "txtTENPO_14"
-        Me.txtTENPO_14.Size = New System.Drawing.Size(52, C_移動先店舗)
+        Me.txtTENPO_14.Size = New System.Drawing.Size(52, 23)
         Me.txtTENPO_14.TabIndex = 323
         Me.txtTENPO_14.Text = " "
         Me.txtTENPO_14.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -1185,7 +1185,7 @@ Partial Class mFrmMT0732
         Me.txtKOSU_13.Font = New System.Drawing.Font("ＭＳ ゴシック", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txtKOSU_13.Location = New System.Drawing.Point(244, 344)
         Me.txtKOSU_13.Name = "txtKOSU_13"
-        Me.txtKOSU_13.Size = New System.Drawing.Size(76, C_移動先店舗)
+        Me.txtKOSU_13.Size = New System.Drawing.Size(76, 23)
         Me.txtKOSU_13.TabIndex = 322
         Me.txtKOSU_13.Text = " "
         Me.txtKOSU_13.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -1200,7 +1200,7 @@ Partial Class mFrmMT0732
         Me.lblNAME_13.ForeColor = System.Drawing.SystemColors.ControlText
         Me.lblNAME_13.Location = New System.Drawing.Point(72, 344)
         Me.lblNAME_13.Name = "lblNAME_13"
-        Me.lblNAME_13.Size = New System.Drawing.Size(172, C_移動先店舗)
+        Me.lblNAME_13.Size = New System.Drawing.Size(172, 23)
         Me.lblNAME_13.TabIndex = 321
         Me.lblNAME_13.Text = " "
         Me.lblNAME_13.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -1211,7 +1211,7 @@ Partial Class mFrmMT0732
         Me.txtTENPO_13.Font = New System.Drawing.Font("ＭＳ ゴシック", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txtTENPO_13.Location = New System.Drawing.Point(20, 344)
         Me.txtTENPO_13.Name = "txtTENPO_13"
-        Me.txtTENPO_13.Size = New System.Drawing.Size(52, C_移動先店舗)
+        Me.txtTENPO_13.Size = New System.Drawing.Size(52, 23)
         Me.txtTENPO_13.TabIndex = 320
         Me.txtTENPO_13.Text = " "
         Me.txtTENPO_13.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -1222,7 +1222,7 @@ Partial Class mFrmMT0732
         Me.txtKOSU_12.Font = New System.Drawing.Font("ＭＳ ゴシック", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txtKOSU_12.Location = New System.Drawing.Point(244, 320)
         Me.txtKOSU_12.Name = "txtKOSU_12"
-        Me.txtKOSU_12.Size = New System.Drawing.Size(76, C_移動先店舗)
+        Me.txtKOSU_12.Size = New System.Drawing.Size(76, 23)
         Me.txtKOSU_12.TabIndex = 319
         Me.txtKOSU_12.Text = " "
         Me.txtKOSU_12.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -1237,7 +1237,7 @@ Partial Class mFrmMT0732
         Me.lblNAME_12.ForeColor = System.Drawing.SystemColors.ControlText
         Me.lblNAME_12.Location = New System.Drawing.Point(72, 320)
         Me.lblNAME_12.Name = "lblNAME_12"
-        Me.lblNAME_12.Size = New System.Drawing.Size(172, C_移動先店舗)
+        Me.lblNAME_12.Size = New System.Drawing.Size(172, 23)
         Me.lblNAME_12.TabIndex = 318
         Me.lblNAME_12.Text = " "
         Me.lblNAME_12.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -1248,7 +1248,7 @@ Partial Class mFrmMT0732
         Me.txtTENPO_12.Font = New System.Drawing.Font("ＭＳ ゴシック", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txtTENPO_12.Location = New System.Drawing.Point(20, 320)
         Me.txtTENPO_12.Name = "txtTENPO_12"
-        Me.txtTENPO_12.Size = New System.Drawing.Size(52, C_移動先店舗)
+        Me.txtTENPO_12.Size = New System.Drawing.Size(52, 23)
         Me.txtTENPO_12.TabIndex = 317
         Me.txtTENPO_12.Text = " "
         Me.txtTENPO_12.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -1259,7 +1259,7 @@ Partial Class mFrmMT0732
         Me.txtKOSU_11.Font = New System.Drawing.Font("ＭＳ ゴシック", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txtKOSU_11.Location = New System.Drawing.Point(244, 296)
         Me.txtKOSU_11.Name = "txtKOSU_11"
-        Me.txtKOSU_11.Size = New System.Drawing.Size(76, C_移動先店舗)
+        Me.txtKOSU_11.Size = New System.Drawing.Size(76, 23)
         Me.txtKOSU_11.TabIndex = 316
         Me.txtKOSU_11.Text = " "
         Me.txtKOSU_11.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -1274,7 +1274,7 @@ Partial Class mFrmMT0732
         Me.lblNAME_11.ForeColor = System.Drawing.SystemColors.ControlText
         Me.lblNAME_11.Location = New System.Drawing.Point(72, 296)
         Me.lblNAME_11.Name = "lblNAME_11"
-        Me.lblNAME_11.Size = New System.Drawing.Size(172, C_移動先店舗)
+        Me.lblNAME_11.Size = New System.Drawing.Size(172, 23)
         Me.lblNAME_11.TabIndex = 315
         Me.lblNAME_11.Text = " "
         Me.lblNAME_11.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -1285,7 +1285,7 @@ Partial Class mFrmMT0732
         Me.txtTENPO_11.Font = New System.Drawing.Font("ＭＳ ゴシック", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txtTENPO_11.Location = New System.Drawing.Point(20, 296)
         Me.txtTENPO_11.Name = "txtTENPO_11"
-        Me.txtTENPO_11.Size = New System.Drawing.Size(52, C_移動先店舗)
+        Me.txtTENPO_11.Size = New System.Drawing.Size(52, 23)
         Me.txtTENPO_11.TabIndex = 314
         Me.txtTENPO_11.Text = " "
         Me.txtTENPO_11.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -1296,7 +1296,7 @@ Partial Class mFrmMT0732
         Me.txtKOSU_10.Font = New System.Drawing.Font("ＭＳ ゴシック", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txtKOSU_10.Location = New System.Drawing.Point(244, 272)
         Me.txtKOSU_10.Name = "txtKOSU_10"
-        Me.txtKOSU_10.Size = New System.Drawing.Size(76, C_移動先店舗)
+        Me.txtKOSU_10.Size = New System.Drawing.Size(76, 23)
         Me.txtKOSU_10.TabIndex = 313
         Me.txtKOSU_10.Text = " "
         Me.txtKOSU_10.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -1311,7 +1311,7 @@ Partial Class mFrmMT0732
         Me.lblNAME_10.ForeColor = System.Drawing.SystemColors.ControlText
         Me.lblNAME_10.Location = New System.Drawing.Point(72, 272)
         Me.lblNAME_10.Name = "lblNAME_10"
-        Me.lblNAME_10.Size = New System.Drawing.Size(172, C_移動先店舗)
+        Me.lblNAME_10.Size = New System.Drawing.Size(172, 23)
         Me.lblNAME_10.TabIndex = 312
         Me.lblNAME_10.Text = " "
         Me.lblNAME_10.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -1322,7 +1322,7 @@ Partial Class mFrmMT0732
         Me.txtTENPO_10.Font = New System.Drawing.Font("ＭＳ ゴシック", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txtTENPO_10.Location = New System.Drawing.Point(20, 272)
         Me.txtTENPO_10.Name = "txtTENPO_10"
-        Me.txtTENPO_10.Size = New System.Drawing.Size(52, C_移動先店舗)
+        Me.txtTENPO_10.Size = New System.Drawing.Size(52, 23)
         Me.txtTENPO_10.TabIndex = 311
         Me.txtTENPO_10.Text = " "
         Me.txtTENPO_10.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -1333,7 +1333,7 @@ Partial Class mFrmMT0732
         Me.txtKOSU_09.Font = New System.Drawing.Font("ＭＳ ゴシック", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txtKOSU_09.Location = New System.Drawing.Point(244, 248)
         Me.txtKOSU_09.Name = "txtKOSU_09"
-        Me.txtKOSU_09.Size = New System.Drawing.Size(76, C_移動先店舗)
+        Me.txtKOSU_09.Size = New System.Drawing.Size(76, 23)
         Me.txtKOSU_09.TabIndex = 310
         Me.txtKOSU_09.Text = " "
         Me.txtKOSU_09.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -1348,7 +1348,7 @@ Partial Class mFrmMT0732
         Me.lblNAME_09.ForeColor = System.Drawing.SystemColors.ControlText
         Me.lblNAME_09.Location = New System.Drawing.Point(72, 248)
         Me.lblNAME_09.Name = "lblNAME_09"
-        Me.lblNAME_09.Size = New System.Drawing.Size(172, C_移動先店舗)
+        Me.lblNAME_09.Size = New System.Drawing.Size(172, 23)
         Me.lblNAME_09.TabIndex = 309
         Me.lblNAME_09.Text = " "
         Me.lblNAME_09.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -1359,7 +1359,7 @@ Partial Class mFrmMT0732
         Me.txtTENPO_09.Font = New System.Drawing.Font("ＭＳ ゴシック", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txtTENPO_09.Location = New System.Drawing.Point(20, 248)
         Me.txtTENPO_09.Name = "txtTENPO_09"
-        Me.txtTENPO_09.Size = New System.Drawing.Size(52, C_移動先店舗)
+        Me.txtTENPO_09.Size = New System.Drawing.Size(52, 23)
         Me.txtTENPO_09.TabIndex = 308
         Me.txtTENPO_09.Text = " "
         Me.txtTENPO_09.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -1370,7 +1370,7 @@ Partial Class mFrmMT0732
         Me.txtKOSU_08.Font = New System.Drawing.Font("ＭＳ ゴシック", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txtKOSU_08.Location = New System.Drawing.Point(244, 224)
         Me.txtKOSU_08.Name = "txtKOSU_08"
-        Me.txtKOSU_08.Size = New System.Drawing.Size(76, C_移動先店舗)
+        Me.txtKOSU_08.Size = New System.Drawing.Size(76, 23)
         Me.txtKOSU_08.TabIndex = 307
         Me.txtKOSU_08.Text = " "
         Me.txtKOSU_08.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -1385,7 +1385,7 @@ Partial Class mFrmMT0732
         Me.lblNAME_08.ForeColor = System.Drawing.SystemColors.ControlText
         Me.lblNAME_08.Location = New System.Drawing.Point(72, 224)
         Me.lblNAME_08.Name = "lblNAME_08"
-        Me.lblNAME_08.Size = New System.Drawing.Size(172, C_移動先店舗)
+        Me.lblNAME_08.Size = New System.Drawing.Size(172, 23)
         Me.lblNAME_08.TabIndex = 306
         Me.lblNAME_08.Text = " "
         Me.lblNAME_08.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -1396,7 +1396,7 @@ Partial Class mFrmMT0732
         Me.txtTENPO_08.Font = New System.Drawing.Font("ＭＳ ゴシック", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txtTENPO_08.Location = New System.Drawing.Point(20, 224)
         Me.txtTENPO_08.Name = "txtTENPO_08"
-        Me.txtTENPO_08.Size = New System.Drawing.Size(52, C_移動先店舗)
+        Me.txtTENPO_08.Size = New System.Drawing.Size(52, 23)
         Me.txtTENPO_08.TabIndex = 305
         Me.txtTENPO_08.Text = " "
         Me.txtTENPO_08.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -1405,9 +1405,9 @@ Partial Class mFrmMT0732
         'txtKOSU_07
         '
         Me.txtKOSU_07.Font = New System.Drawing.Font("ＭＳ ゴシック", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.txtKOSU_07.Location = New System.Drawing.Point(244, C_ComboBoxWidth)
+        Me.txtKOSU_07.Location = New System.Drawing.Point(244, 200)
         Me.txtKOSU_07.Name = "txtKOSU_07"
-        Me.txtKOSU_07.Size = New System.Drawing.Size(76, C_移動先店舗)
+        Me.txtKOSU_07.Size = New System.Drawing.Size(76, 23)
         Me.txtKOSU_07.TabIndex = 304
         Me.txtKOSU_07.Text = " "
         Me.txtKOSU_07.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -1420,9 +1420,9 @@ Partial Class mFrmMT0732
         Me.lblNAME_07.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.lblNAME_07.Font = New System.Drawing.Font("ＭＳ ゴシック", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lblNAME_07.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.lblNAME_07.Location = New System.Drawing.Point(72, C_ComboBoxWidth)
+        Me.lblNAME_07.Location = New System.Drawing.Point(72, 200)
         Me.lblNAME_07.Name = "lblNAME_07"
-        Me.lblNAME_07.Size = New System.Drawing.Size(172, C_移動先店舗)
+        Me.lblNAME_07.Size = New System.Drawing.Size(172, 23)
         Me.lblNAME_07.TabIndex = 303
         Me.lblNAME_07.Text = " "
         Me.lblNAME_07.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -1431,9 +1431,9 @@ Partial Class mFrmMT0732
         'txtTENPO_07
         '
         Me.txtTENPO_07.Font = New System.Drawing.Font("ＭＳ ゴシック", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.txtTENPO_07.Location = New System.Drawing.Point(20, C_ComboBoxWidth)
+        Me.txtTENPO_07.Location = New System.Drawing.Point(20, 200)
         Me.txtTENPO_07.Name = "txtTENPO_07"
-        Me.txtTENPO_07.Size = New System.Drawing.Size(52, C_移動先店舗)
+        Me.txtTENPO_07.Size = New System.Drawing.Size(52, 23)
         Me.txtTENPO_07.TabIndex = 302
         Me.txtTENPO_07.Text = " "
         Me.txtTENPO_07.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -1444,7 +1444,7 @@ Partial Class mFrmMT0732
         Me.txtKOSU_06.Font = New System.Drawing.Font("ＭＳ ゴシック", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txtKOSU_06.Location = New System.Drawing.Point(244, 176)
         Me.txtKOSU_06.Name = "txtKOSU_06"
-        Me.txtKOSU_06.Size = New System.Drawing.Size(76, C_移動先店舗)
+        Me.txtKOSU_06.Size = New System.Drawing.Size(76, 23)
         Me.txtKOSU_06.TabIndex = 301
         Me.txtKOSU_06.Text = " "
         Me.txtKOSU_06.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -1459,7 +1459,7 @@ Partial Class mFrmMT0732
         Me.lblNAME_06.ForeColor = System.Drawing.SystemColors.ControlText
         Me.lblNAME_06.Location = New System.Drawing.Point(72, 176)
         Me.lblNAME_06.Name = "lblNAME_06"
-        Me.lblNAME_06.Size = New System.Drawing.Size(172, C_移動先店舗)
+        Me.lblNAME_06.Size = New System.Drawing.Size(172, 23)
         Me.lblNAME_06.TabIndex = 300
         Me.lblNAME_06.Text = " "
         Me.lblNAME_06.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -1470,7 +1470,7 @@ Partial Class mFrmMT0732
         Me.txtTENPO_06.Font = New System.Drawing.Font("ＭＳ ゴシック", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txtTENPO_06.Location = New System.Drawing.Point(20, 176)
         Me.txtTENPO_06.Name = "txtTENPO_06"
-        Me.txtTENPO_06.Size = New System.Drawing.Size(52, C_移動先店舗)
+        Me.txtTENPO_06.Size = New System.Drawing.Size(52, 23)
         Me.txtTENPO_06.TabIndex = 299
         Me.txtTENPO_06.Text = " "
         Me.txtTENPO_06.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -1479,9 +1479,9 @@ Partial Class mFrmMT0732
         'txtKOSU_05
         '
         Me.txtKOSU_05.Font = New System.Drawing.Font("ＭＳ ゴシック", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.txtKOSU_05.Location = New System.Drawing.Point(244, C_Left_A)
+        Me.txtKOSU_05.Location = New System.Drawing.Point(244, 152)
         Me.txtKOSU_05.Name = "txtKOSU_05"
-        Me.txtKOSU_05.Size = New System.Drawing.Size(76, C_移動先店舗)
+        Me.txtKOSU_05.Size = New System.Drawing.Size(76, 23)
         Me.txtKOSU_05.TabIndex = 298
         Me.txtKOSU_05.Text = " "
         Me.txtKOSU_05.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -1494,9 +1494,9 @@ Partial Class mFrmMT0732
         Me.lblNAME_05.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.lblNAME_05.Font = New System.Drawing.Font("ＭＳ ゴシック", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lblNAME_05.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.lblNAME_05.Location = New System.Drawing.Point(72, C_Left_A)
+        Me.lblNAME_05.Location = New System.Drawing.Point(72, 152)
         Me.lblNAME_05.Name = "lblNAME_05"
-        Me.lblNAME_05.Size = New System.Drawing.Size(172, C_移動先店舗)
+        Me.lblNAME_05.Size = New System.Drawing.Size(172, 23)
         Me.lblNAME_05.TabIndex = 297
         Me.lblNAME_05.Text = " "
         Me.lblNAME_05.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -1505,9 +1505,9 @@ Partial Class mFrmMT0732
         'txtTENPO_05
         '
         Me.txtTENPO_05.Font = New System.Drawing.Font("ＭＳ ゴシック", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.txtTENPO_05.Location = New System.Drawing.Point(20, C_Left_A)
+        Me.txtTENPO_05.Location = New System.Drawing.Point(20, 152)
         Me.txtTENPO_05.Name = "txtTENPO_05"
-        Me.txtTENPO_05.Size = New System.Drawing.Size(52, C_移動先店舗)
+        Me.txtTENPO_05.Size = New System.Drawing.Size(52, 23)
         Me.txtTENPO_05.TabIndex = 296
         Me.txtTENPO_05.Text = " "
         Me.txtTENPO_05.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -1518,7 +1518,7 @@ Partial Class mFrmMT0732
         Me.txtKOSU_04.Font = New System.Drawing.Font("ＭＳ ゴシック", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txtKOSU_04.Location = New System.Drawing.Point(244, 128)
         Me.txtKOSU_04.Name = "txtKOSU_04"
-        Me.txtKOSU_04.Size = New System.Drawing.Size(76, C_移動先店舗)
+        Me.txtKOSU_04.Size = New System.Drawing.Size(76, 23)
         Me.txtKOSU_04.TabIndex = 295
         Me.txtKOSU_04.Text = " "
         Me.txtKOSU_04.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -1533,7 +1533,7 @@ Partial Class mFrmMT0732
         Me.lblNAME_04.ForeColor = System.Drawing.SystemColors.ControlText
         Me.lblNAME_04.Location = New System.Drawing.Point(72, 128)
         Me.lblNAME_04.Name = "lblNAME_04"
-        Me.lblNAME_04.Size = New System.Drawing.Size(172, C_移動先店舗)
+        Me.lblNAME_04.Size = New System.Drawing.Size(172, 23)
         Me.lblNAME_04.TabIndex = 294
         Me.lblNAME_04.Text = " "
         Me.lblNAME_04.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -1544,7 +1544,7 @@ Partial Class mFrmMT0732
         Me.txtTENPO_04.Font = New System.Drawing.Font("ＭＳ ゴシック", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txtTENPO_04.Location = New System.Drawing.Point(20, 128)
         Me.txtTENPO_04.Name = "txtTENPO_04"
-        Me.txtTENPO_04.Size = New System.Drawing.Size(52, C_移動先店舗)
+        Me.txtTENPO_04.Size = New System.Drawing.Size(52, 23)
         Me.txtTENPO_04.TabIndex = 293
         Me.txtTENPO_04.Text = " "
         Me.txtTENPO_04.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -1555,7 +1555,7 @@ Partial Class mFrmMT0732
         Me.txtKOSU_03.Font = New System.Drawing.Font("ＭＳ ゴシック", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txtKOSU_03.Location = New System.Drawing.Point(244, 104)
         Me.txtKOSU_03.Name = "txtKOSU_03"
-        Me.txtKOSU_03.Size = New System.Drawing.Size(76, C_移動先店舗)
+        Me.txtKOSU_03.Size = New System.Drawing.Size(76, 23)
         Me.txtKOSU_03.TabIndex = 292
         Me.txtKOSU_03.Text = " "
         Me.txtKOSU_03.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -1570,7 +1570,7 @@ Partial Class mFrmMT0732
         Me.lblNAME_03.ForeColor = System.Drawing.SystemColors.ControlText
         Me.lblNAME_03.Location = New System.Drawing.Point(72, 104)
         Me.lblNAME_03.Name = "lblNAME_03"
-        Me.lblNAME_03.Size = New System.Drawing.Size(172, C_移動先店舗)
+        Me.lblNAME_03.Size = New System.Drawing.Size(172, 23)
         Me.lblNAME_03.TabIndex = 291
         Me.lblNAME_03.Text = " "
         Me.lblNAME_03.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -1581,7 +1581,7 @@ Partial Class mFrmMT0732
         Me.txtTENPO_03.Font = New System.Drawing.Font("ＭＳ ゴシック", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txtTENPO_03.Location = New System.Drawing.Point(20, 104)
         Me.txtTENPO_03.Name = "txtTENPO_03"
-        Me.txtTENPO_03.Size = New System.Drawing.Size(52, C_移動先店舗)
+        Me.txtTENPO_03.Size = New System.Drawing.Size(52, 23)
         Me.txtTENPO_03.TabIndex = 290
         Me.txtTENPO_03.Text = " "
         Me.txtTENPO_03.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -1592,7 +1592,7 @@ Partial Class mFrmMT0732
         Me.txtKOSU_02.Font = New System.Drawing.Font("ＭＳ ゴシック", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txtKOSU_02.Location = New System.Drawing.Point(244, 80)
         Me.txtKOSU_02.Name = "txtKOSU_02"
-        Me.txtKOSU_02.Size = New System.Drawing.Size(76, C_移動先店舗)
+        Me.txtKOSU_02.Size = New System.Drawing.Size(76, 23)
         Me.txtKOSU_02.TabIndex = 289
         Me.txtKOSU_02.Text = " "
         Me.txtKOSU_02.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -1607,7 +1607,7 @@ Partial Class mFrmMT0732
         Me.lblNAME_02.ForeColor = System.Drawing.SystemColors.ControlText
         Me.lblNAME_02.Location = New System.Drawing.Point(72, 80)
         Me.lblNAME_02.Name = "lblNAME_02"
-        Me.lblNAME_02.Size = New System.Drawing.Size(172, C_移動先店舗)
+        Me.lblNAME_02.Size = New System.Drawing.Size(172, 23)
         Me.lblNAME_02.TabIndex = 288
         Me.lblNAME_02.Text = " "
         Me.lblNAME_02.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -1618,7 +1618,7 @@ Partial Class mFrmMT0732
         Me.txtTENPO_02.Font = New System.Drawing.Font("ＭＳ ゴシック", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txtTENPO_02.Location = New System.Drawing.Point(20, 80)
         Me.txtTENPO_02.Name = "txtTENPO_02"
-        Me.txtTENPO_02.Size = New System.Drawing.Size(52, C_移動先店舗)
+        Me.txtTENPO_02.Size = New System.Drawing.Size(52, 23)
         Me.txtTENPO_02.TabIndex = 287
         Me.txtTENPO_02.Text = " "
         Me.txtTENPO_02.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -1629,7 +1629,7 @@ Partial Class mFrmMT0732
         Me.txtKOSU_01.Font = New System.Drawing.Font("ＭＳ ゴシック", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txtKOSU_01.Location = New System.Drawing.Point(244, 56)
         Me.txtKOSU_01.Name = "txtKOSU_01"
-        Me.txtKOSU_01.Size = New System.Drawing.Size(76, C_移動先店舗)
+        Me.txtKOSU_01.Size = New System.Drawing.Size(76, 23)
         Me.txtKOSU_01.TabIndex = 286
         Me.txtKOSU_01.Text = " "
         Me.txtKOSU_01.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -1644,7 +1644,7 @@ Partial Class mFrmMT0732
         Me.lblNAME_01.ForeColor = System.Drawing.SystemColors.ControlText
         Me.lblNAME_01.Location = New System.Drawing.Point(72, 56)
         Me.lblNAME_01.Name = "lblNAME_01"
-        Me.lblNAME_01.Size = New System.Drawing.Size(172, C_移動先店舗)
+        Me.lblNAME_01.Size = New System.Drawing.Size(172, 23)
         Me.lblNAME_01.TabIndex = 285
         Me.lblNAME_01.Text = " "
         Me.lblNAME_01.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -1655,7 +1655,7 @@ Partial Class mFrmMT0732
         Me.txtTENPO_01.Font = New System.Drawing.Font("ＭＳ ゴシック", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txtTENPO_01.Location = New System.Drawing.Point(20, 56)
         Me.txtTENPO_01.Name = "txtTENPO_01"
-        Me.txtTENPO_01.Size = New System.Drawing.Size(52, C_移動先店舗)
+        Me.txtTENPO_01.Size = New System.Drawing.Size(52, 23)
         Me.txtTENPO_01.TabIndex = 0
         Me.txtTENPO_01.Text = " "
         Me.txtTENPO_01.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -1666,7 +1666,7 @@ Partial Class mFrmMT0732
         Me.txtKOSU_45.Font = New System.Drawing.Font("ＭＳ ゴシック", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txtKOSU_45.Location = New System.Drawing.Point(900, 392)
         Me.txtKOSU_45.Name = "txtKOSU_45"
-        Me.txtKOSU_45.Size = New System.Drawing.Size(76, C_移動先店舗)
+        Me.txtKOSU_45.Size = New System.Drawing.Size(76, 23)
         Me.txtKOSU_45.TabIndex = 424
         Me.txtKOSU_45.Text = " "
         Me.txtKOSU_45.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -1681,7 +1681,7 @@ Partial Class mFrmMT0732
         Me.lblNAME_45.ForeColor = System.Drawing.SystemColors.ControlText
         Me.lblNAME_45.Location = New System.Drawing.Point(728, 392)
         Me.lblNAME_45.Name = "lblNAME_45"
-        Me.lblNAME_45.Size = New System.Drawing.Size(172, C_移動先店舗)
+        Me.lblNAME_45.Size = New System.Drawing.Size(172, 23)
         Me.lblNAME_45.TabIndex = 423
         Me.lblNAME_45.Text = " "
         Me.lblNAME_45.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -1692,7 +1692,7 @@ Partial Class mFrmMT0732
         Me.txtTENPO_45.Font = New System.Drawing.Font("ＭＳ ゴシック", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txtTENPO_45.Location = New System.Drawing.Point(676, 392)
         Me.txtTENPO_45.Name = "txtTENPO_45"
-        Me.txtTENPO_45.Size = New System.Drawing.Size(52, C_移動先店舗)
+        Me.txtTENPO_45.Size = New System.Drawing.Size(52, 23)
         Me.txtTENPO_45.TabIndex = 422
         Me.txtTENPO_45.Text = " "
         Me.txtTENPO_45.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -1703,7 +1703,7 @@ Partial Class mFrmMT0732
         Me.txtKOSU_44.Font = New System.Drawing.Font("ＭＳ ゴシック", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txtKOSU_44.Location = New System.Drawing.Point(900, 368)
         Me.txtKOSU_44.Name = "txtKOSU_44"
-        Me.txtKOSU_44.Size = New System.Drawing.Size(76, C_移動先店舗)
+        Me.txtKOSU_44.Size = New System.Drawing.Size(76, 23)
         Me.txtKOSU_44.TabIndex = 421
         Me.txtKOSU_44.Text = " "
         Me.txtKOSU_44.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -1718,7 +1718,7 @@ Partial Class mFrmMT0732
         Me.lblNAME_44.ForeColor = System.Drawing.SystemColors.ControlText
         Me.lblNAME_44.Location = New System.Drawing.Point(728, 368)
         Me.lblNAME_44.Name = "lblNAME_44"
-        Me.lblNAME_44.Size = New System.Drawing.Size(172, C_移動先店舗)
+        Me.lblNAME_44.Size = New System.Drawing.Size(172, 23)
         Me.lblNAME_44.TabIndex = 420
         Me.lblNAME_44.Text = " "
         Me.lblNAME_44.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -1729,7 +1729,7 @@ Partial Class mFrmMT0732
         Me.txtTENPO_44.Font = New System.Drawing.Font("ＭＳ ゴシック", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txtTENPO_44.Location = New System.Drawing.Point(676, 368)
         Me.txtTENPO_44.Name = "txtTENPO_44"
-        Me.txtTENPO_44.Size = New System.Drawing.Size(52, C_移動先店舗)
+        Me.txtTENPO_44.Size = New System.Drawing.Size(52, 23)
         Me.txtTENPO_44.TabIndex = 419
         Me.txtTENPO_44.Text = " "
         Me.txtTENPO_44.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -1740,7 +1740,7 @@ Partial Class mFrmMT0732
         Me.txtKOSU_43.Font = New System.Drawing.Font("ＭＳ ゴシック", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txtKOSU_43.Location = New System.Drawing.Point(900, 344)
         Me.txtKOSU_43.Name = "txtKOSU_43"
-        Me.txtKOSU_43.Size = New System.Drawing.Size(76, C_移動先店舗)
+        Me.txtKOSU_43.Size = New System.Drawing.Size(76, 23)
         Me.txtKOSU_43.TabIndex = 418
         Me.txtKOSU_43.Text = " "
         Me.txtKOSU_43.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -1755,7 +1755,7 @@ Partial Class mFrmMT0732
         Me.lblNAME_43.ForeColor = System.Drawing.SystemColors.ControlText
         Me.lblNAME_43.Location = New System.Drawing.Point(728, 344)
         Me.lblNAME_43.Name = "lblNAME_43"
-        Me.lblNAME_43.Size = New System.Drawing.Size(172, C_移動先店舗)
+        Me.lblNAME_43.Size = New System.Drawing.Size(172, 23)
         Me.lblNAME_43.TabIndex = 417
         Me.lblNAME_43.Text = " "
         Me.lblNAME_43.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -1766,7 +1766,7 @@ Partial Class mFrmMT0732
         Me.txtTENPO_43.Font = New System.Drawing.Font("ＭＳ ゴシック", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txtTENPO_43.Location = New System.Drawing.Point(676, 344)
         Me.txtTENPO_43.Name = "txtTENPO_43"
-        Me.txtTENPO_43.Size = New System.Drawing.Size(52, C_移動先店舗)
+        Me.txtTENPO_43.Size = New System.Drawing.Size(52, 23)
         Me.txtTENPO_43.TabIndex = 416
         Me.txtTENPO_43.Text = " "
         Me.txtTENPO_43.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -1777,7 +1777,7 @@ Partial Class mFrmMT0732
         Me.txtKOSU_42.Font = New System.Drawing.Font("ＭＳ ゴシック", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txtKOSU_42.Location = New System.Drawing.Point(900, 320)
         Me.txtKOSU_42.Name = "txtKOSU_42"
-        Me.txtKOSU_42.Size = New System.Drawing.Size(76, C_移動先店舗)
+        Me.txtKOSU_42.Size = New System.Drawing.Size(76, 23)
         Me.txtKOSU_42.TabIndex = 415
         Me.txtKOSU_42.Text = " "
         Me.txtKOSU_42.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -1792,7 +1792,7 @@ Partial Class mFrmMT0732
         Me.lblNAME_42.ForeColor = System.Drawing.SystemColors.ControlText
         Me.lblNAME_42.Location = New System.Drawing.Point(728, 320)
         Me.lblNAME_42.Name = "lblNAME_42"
-        Me.lblNAME_42.Size = New System.Drawing.Size(172, C_移動先店舗)
+        Me.lblNAME_42.Size = New System.Drawing.Size(172, 23)
         Me.lblNAME_42.TabIndex = 414
         Me.lblNAME_42.Text = " "
         Me.lblNAME_42.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -1803,7 +1803,7 @@ Partial Class mFrmMT0732
         Me.txtTENPO_42.Font = New System.Drawing.Font("ＭＳ ゴシック", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txtTENPO_42.Location = New System.Drawing.Point(676, 320)
         Me.txtTENPO_42.Name = "txtTENPO_42"
-        Me.txtTENPO_42.Size = New System.Drawing.Size(52, C_移動先店舗)
+        Me.txtTENPO_42.Size = New System.Drawing.Size(52, 23)
         Me.txtTENPO_42.TabIndex = 413
         Me.txtTENPO_42.Text = " "
         Me.txtTENPO_42.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -1814,7 +1814,7 @@ Partial Class mFrmMT0732
         Me.txtKOSU_41.Font = New System.Drawing.Font("ＭＳ ゴシック", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txtKOSU_41.Location = New System.Drawing.Point(900, 296)
         Me.txtKOSU_41.Name = "txtKOSU_41"
-        Me.txtKOSU_41.Size = New System.Drawing.Size(76, C_移動先店舗)
+        Me.txtKOSU_41.Size = New System.Drawing.Size(76, 23)
         Me.txtKOSU_41.TabIndex = 412
         Me.txtKOSU_41.Text = " "
         Me.txtKOSU_41.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -1829,7 +1829,7 @@ Partial Class mFrmMT0732
         Me.lblNAME_41.ForeColor = System.Drawing.SystemColors.ControlText
         Me.lblNAME_41.Location = New System.Drawing.Point(728, 296)
         Me.lblNAME_41.Name = "lblNAME_41"
-        Me.lblNAME_41.Size = New System.Drawing.Size(172, C_移動先店舗)
+        Me.lblNAME_41.Size = New System.Drawing.Size(172, 23)
         Me.lblNAME_41.TabIndex = 411
         Me.lblNAME_41.Text = " "
         Me.lblNAME_41.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -1840,7 +1840,7 @@ Partial Class mFrmMT0732
         Me.txtTENPO_41.Font = New System.Drawing.Font("ＭＳ ゴシック", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txtTENPO_41.Location = New System.Drawing.Point(676, 296)
         Me.txtTENPO_41.Name = "txtTENPO_41"
-        Me.txtTENPO_41.Size = New System.Drawing.Size(52, C_移動先店舗)
+        Me.txtTENPO_41.Size = New System.Drawing.Size(52, 23)
         Me.txtTENPO_41.TabIndex = 410
         Me.txtTENPO_41.Text = " "
         Me.txtTENPO_41.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -1851,7 +1851,7 @@ Partial Class mFrmMT0732
         Me.txtKOSU_40.Font = New System.Drawing.Font("ＭＳ ゴシック", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txtKOSU_40.Location = New System.Drawing.Point(900, 272)
         Me.txtKOSU_40.Name = "txtKOSU_40"
-        Me.txtKOSU_40.Size = New System.Drawing.Size(76, C_移動先店舗)
+        Me.txtKOSU_40.Size = New System.Drawing.Size(76, 23)
         Me.txtKOSU_40.TabIndex = 409
         Me.txtKOSU_40.Text = " "
         Me.txtKOSU_40.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -1866,7 +1866,7 @@ Partial Class mFrmMT0732
         Me.lblNAME_40.ForeColor = System.Drawing.SystemColors.ControlText
         Me.lblNAME_40.Location = New System.Drawing.Point(728, 272)
         Me.lblNAME_40.Name = "lblNAME_40"
-        Me.lblNAME_40.Size = New System.Drawing.Size(172, C_移動先店舗)
+        Me.lblNAME_40.Size = New System.Drawing.Size(172, 23)
         Me.lblNAME_40.TabIndex = 408
         Me.lblNAME_40.Text = " "
         Me.lblNAME_40.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -1877,7 +1877,7 @@ Partial Class mFrmMT0732
         Me.txtTENPO_40.Font = New System.Drawing.Font("ＭＳ ゴシック", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txtTENPO_40.Location = New System.Drawing.Point(676, 272)
         Me.txtTENPO_40.Name = "txtTENPO_40"
-        Me.txtTENPO_40.Size = New System.Drawing.Size(52, C_移動先店舗)
+        Me.txtTENPO_40.Size = New System.Drawing.Size(52, 23)
         Me.txtTENPO_40.TabIndex = 407
         Me.txtTENPO_40.Text = " "
         Me.txtTENPO_40.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -1888,7 +1888,7 @@ Partial Class mFrmMT0732
         Me.txtKOSU_39.Font = New System.Drawing.Font("ＭＳ ゴシック", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txtKOSU_39.Location = New System.Drawing.Point(900, 248)
         Me.txtKOSU_39.Name = "txtKOSU_39"
-        Me.txtKOSU_39.Size = New System.Drawing.Size(76, C_移動先店舗)
+        Me.txtKOSU_39.Size = New System.Drawing.Size(76, 23)
         Me.txtKOSU_39.TabIndex = 406
         Me.txtKOSU_39.Text = " "
         Me.txtKOSU_39.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -1903,7 +1903,7 @@ Partial Class mFrmMT0732
         Me.lblNAME_39.ForeColor = System.Drawing.SystemColors.ControlText
         Me.lblNAME_39.Location = New System.Drawing.Point(728, 248)
         Me.lblNAME_39.Name = "lblNAME_39"
-        Me.lblNAME_39.Size = New System.Drawing.Size(172, C_移動先店舗)
+        Me.lblNAME_39.Size = New System.Drawing.Size(172, 23)
         Me.lblNAME_39.TabIndex = 405
         Me.lblNAME_39.Text = " "
         Me.lblNAME_39.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -1914,7 +1914,7 @@ Partial Class mFrmMT0732
         Me.txtTENPO_39.Font = New System.Drawing.Font("ＭＳ ゴシック", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txtTENPO_39.Location = New System.Drawing.Point(676, 248)
         Me.txtTENPO_39.Name = "txtTENPO_39"
-        Me.txtTENPO_39.Size = New System.Drawing.Size(52, C_移動先店舗)
+        Me.txtTENPO_39.Size = New System.Drawing.Size(52, 23)
         Me.txtTENPO_39.TabIndex = 404
         Me.txtTENPO_39.Text = " "
         Me.txtTENPO_39.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -1925,7 +1925,7 @@ Partial Class mFrmMT0732
         Me.txtKOSU_38.Font = New System.Drawing.Font("ＭＳ ゴシック", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txtKOSU_38.Location = New System.Drawing.Point(900, 224)
         Me.txtKOSU_38.Name = "txtKOSU_38"
-        Me.txtKOSU_38.Size = New System.Drawing.Size(76, C_移動先店舗)
+        Me.txtKOSU_38.Size = New System.Drawing.Size(76, 23)
         Me.txtKOSU_38.TabIndex = 403
         Me.txtKOSU_38.Text = " "
         Me.txtKOSU_38.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -1940,7 +1940,7 @@ Partial Class mFrmMT0732
         Me.lblNAME_38.ForeColor = System.Drawing.SystemColors.ControlText
         Me.lblNAME_38.Location = New System.Drawing.Point(728, 224)
         Me.lblNAME_38.Name = "lblNAME_38"
-        Me.lblNAME_38.Size = New System.Drawing.Size(172, C_移動先店舗)
+        Me.lblNAME_38.Size = New System.Drawing.Size(172, 23)
         Me.lblNAME_38.TabIndex = 402
         Me.lblNAME_38.Text = " "
         Me.lblNAME_38.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -1951,7 +1951,7 @@ Partial Class mFrmMT0732
         Me.txtTENPO_38.Font = New System.Drawing.Font("ＭＳ ゴシック", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txtTENPO_38.Location = New System.Drawing.Point(676, 224)
         Me.txtTENPO_38.Name = "txtTENPO_38"
-        Me.txtTENPO_38.Size = New System.Drawing.Size(52, C_移動先店舗)
+        Me.txtTENPO_38.Size = New System.Drawing.Size(52, 23)
         Me.txtTENPO_38.TabIndex = 401
         Me.txtTENPO_38.Text = " "
         Me.txtTENPO_38.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -1960,9 +1960,9 @@ Partial Class mFrmMT0732
         'txtKOSU_37
         '
         Me.txtKOSU_37.Font = New System.Drawing.Font("ＭＳ ゴシック", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.txtKOSU_37.Location = New System.Drawing.Point(900, C_ComboBoxWidth)
+        Me.txtKOSU_37.Location = New System.Drawing.Point(900, 200)
         Me.txtKOSU_37.Name = "txtKOSU_37"
-        Me.txtKOSU_37.Size = New System.Drawing.Size(76, C_移動先店舗)
+        Me.txtKOSU_37.Size = New System.Drawing.Size(76, 23)
         Me.txtKOSU_37.TabIndex = 400
         Me.txtKOSU_37.Text = " "
         Me.txtKOSU_37.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -1975,9 +1975,9 @@ Partial Class mFrmMT0732
         Me.lblNAME_37.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.lblNAME_37.Font = New System.Drawing.Font("ＭＳ ゴシック", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lblNAME_37.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.lblNAME_37.Location = New System.Drawing.Point(728, C_ComboBoxWidth)
+        Me.lblNAME_37.Location = New System.Drawing.Point(728, 200)
         Me.lblNAME_37.Name = "lblNAME_37"
-        Me.lblNAME_37.Size = New System.Drawing.Size(172, C_移動先店舗)
+        Me.lblNAME_37.Size = New System.Drawing.Size(172, 23)
         Me.lblNAME_37.TabIndex = 399
         Me.lblNAME_37.Text = " "
         Me.lblNAME_37.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -1986,9 +1986,9 @@ Partial Class mFrmMT0732
         'txtTENPO_37
         '
         Me.txtTENPO_37.Font = New System.Drawing.Font("ＭＳ ゴシック", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.txtTENPO_37.Location = New System.Drawing.Point(676, C_ComboBoxWidth)
+        Me.txtTENPO_37.Location = New System.Drawing.Point(676, 200)
         Me.txtTENPO_37.Name = "txtTENPO_37"
-        Me.txtTENPO_37.Size = New System.Drawing.Size(52, C_移動先店舗)
+        Me.txtTENPO_37.Size = New System.Drawing.Size(52, 23)
         Me.txtTENPO_37.TabIndex = 398
         Me.txtTENPO_37.Text = " "
         Me.txtTENPO_37.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -1999,7 +1999,7 @@ Partial Class mFrmMT0732
         Me.txtKOSU_36.Font = New System.Drawing.Font("ＭＳ ゴシック", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txtKOSU_36.Location = New System.Drawing.Point(900, 176)
         Me.txtKOSU_36.Name = "txtKOSU_36"
-        Me.txtKOSU_36.Size = New System.Drawing.Size(76, C_移動先店舗)
+        Me.txtKOSU_36.Size = New System.Drawing.Size(76, 23)
         Me.txtKOSU_36.TabIndex = 397
         Me.txtKOSU_36.Text = " "
         Me.txtKOSU_36.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -2014,7 +2014,7 @@ Partial Class mFrmMT0732
         Me.lblNAME_36.ForeColor = System.Drawing.SystemColors.ControlText
         Me.lblNAME_36.Location = New System.Drawing.Point(728, 176)
         Me.lblNAME_36.Name = "lblNAME_36"
-        Me.lblNAME_36.Size = New System.Drawing.Size(172, C_移動先店舗)
+        Me.lblNAME_36.Size = New System.Drawing.Size(172, 23)
         Me.lblNAME_36.TabIndex = 396
         Me.lblNAME_36.Text = " "
         Me.lblNAME_36.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -2025,7 +2025,7 @@ Partial Class mFrmMT0732
         Me.txtTENPO_36.Font = New System.Drawing.Font("ＭＳ ゴシック", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txtTENPO_36.Location = New System.Drawing.Point(676, 176)
         Me.txtTENPO_36.Name = "txtTENPO_36"
-        Me.txtTENPO_36.Size = New System.Drawing.Size(52, C_移動先店舗)
+        Me.txtTENPO_36.Size = New System.Drawing.Size(52, 23)
         Me.txtTENPO_36.TabIndex = 395
         Me.txtTENPO_36.Text = " "
         Me.txtTENPO_36.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -2034,9 +2034,9 @@ Partial Class mFrmMT0732
         'txtKOSU_35
         '
         Me.txtKOSU_35.Font = New System.Drawing.Font("ＭＳ ゴシック", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.txtKOSU_35.Location = New System.Drawing.Point(900, C_Left_A)
+        Me.txtKOSU_35.Location = New System.Drawing.Point(900, 152)
         Me.txtKOSU_35.Name = "txtKOSU_35"
-        Me.txtKOSU_35.Size = New System.Drawing.Size(76, C_移動先店舗)
+        Me.txtKOSU_35.Size = New System.Drawing.Size(76, 23)
         Me.txtKOSU_35.TabIndex = 394
         Me.txtKOSU_35.Text = " "
         Me.txtKOSU_35.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -2049,9 +2049,9 @@ Partial Class mFrmMT0732
         Me.lblNAME_35.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.lblNAME_35.Font = New System.Drawing.Font("ＭＳ ゴシック", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lblNAME_35.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.lblNAME_35.Location = New System.Drawing.Point(728, C_Left_A)
+        Me.lblNAME_35.Location = New System.Drawing.Point(728, 152)
         Me.lblNAME_35.Name = "lblNAME_35"
-        Me.lblNAME_35.Size = New System.Drawing.Size(172, C_移動先店舗)
+        Me.lblNAME_35.Size = New System.Drawing.Size(172, 23)
         Me.lblNAME_35.TabIndex = 393
         Me.lblNAME_35.Text = " "
         Me.lblNAME_35.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -2060,9 +2060,9 @@ Partial Class mFrmMT0732
         'txtTENPO_35
         '
         Me.txtTENPO_35.Font = New System.Drawing.Font("ＭＳ ゴシック", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.txtTENPO_35.Location = New System.Drawing.Point(676, C_Left_A)
+        Me.txtTENPO_35.Location = New System.Drawing.Point(676, 152)
         Me.txtTENPO_35.Name = "txtTENPO_35"
-        Me.txtTENPO_35.Size = New System.Drawing.Size(52, C_移動先店舗)
+        Me.txtTENPO_35.Size = New System.Drawing.Size(52, 23)
         Me.txtTENPO_35.TabIndex = 392
         Me.txtTENPO_35.Text = " "
         Me.txtTENPO_35.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -2073,7 +2073,7 @@ Partial Class mFrmMT0732
         Me.txtKOSU_34.Font = New System.Drawing.Font("ＭＳ ゴシック", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txtKOSU_34.Location = New System.Drawing.Point(900, 128)
         Me.txtKOSU_34.Name = "txtKOSU_34"
-        Me.txtKOSU_34.Size = New System.Drawing.Size(76, C_移動先店舗)
+        Me.txtKOSU_34.Size = New System.Drawing.Size(76, 23)
         Me.txtKOSU_34.TabIndex = 391
         Me.txtKOSU_34.Text = " "
         Me.txtKOSU_34.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -2088,7 +2088,7 @@ Partial Class mFrmMT0732
         Me.lblNAME_34.ForeColor = System.Drawing.SystemColors.ControlText
         Me.lblNAME_34.Location = New System.Drawing.Point(728, 128)
         Me.lblNAME_34.Name = "lblNAME_34"
-        Me.lblNAME_34.Size = New System.Drawing.Size(172, C_移動先店舗)
+        Me.lblNAME_34.Size = New System.Drawing.Size(172, 23)
         Me.lblNAME_34.TabIndex = 390
         Me.lblNAME_34.Text = " "
         Me.lblNAME_34.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -2099,7 +2099,7 @@ Partial Class mFrmMT0732
         Me.txtTENPO_34.Font = New System.Drawing.Font("ＭＳ ゴシック", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txtTENPO_34.Location = New System.Drawing.Point(676, 128)
         Me.txtTENPO_34.Name = "txtTENPO_34"
-        Me.txtTENPO_34.Size = New System.Drawing.Size(52, C_移動先店舗)
+        Me.txtTENPO_34.Size = New System.Drawing.Size(52, 23)
         Me.txtTENPO_34.TabIndex = 389
         Me.txtTENPO_34.Text = " "
         Me.txtTENPO_34.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -2110,7 +2110,7 @@ Partial Class mFrmMT0732
         Me.txtKOSU_33.Font = New System.Drawing.Font("ＭＳ ゴシック", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txtKOSU_33.Location = New System.Drawing.Point(900, 104)
         Me.txtKOSU_33.Name = "txtKOSU_33"
-        Me.txtKOSU_33.Size = New System.Drawing.Size(76, C_移動先店舗)
+        Me.txtKOSU_33.Size = New System.Drawing.Size(76, 23)
         Me.txtKOSU_33.TabIndex = 388
         Me.txtKOSU_33.Text = " "
         Me.txtKOSU_33.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -2125,8 +2125,8 @@ Partial Class mFrmMT0732
         Me.lblNAME_33.ForeColor = System.Drawing.SystemColors.ControlText
         Me.lblNAME_33.Location = New System.Drawing.Point(728, 104)
         Me.lblNAME_33.Name = "lblNAME_33"
-        Me.lblNAME_33.Size = New System.Drawing.Size(172, C_移動先店舗)
-        Me.lblNAME_33.TabIndex = C_Left_C
+        Me.lblNAME_33.Size = New System.Drawing.Size(172, 23)
+        Me.lblNAME_33.TabIndex = 387
         Me.lblNAME_33.Text = " "
         Me.lblNAME_33.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.lblNAME_33.Visible = False
@@ -2136,7 +2136,7 @@ Partial Class mFrmMT0732
         Me.txtTENPO_33.Font = New System.Drawing.Font("ＭＳ ゴシック", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txtTENPO_33.Location = New System.Drawing.Point(676, 104)
         Me.txtTENPO_33.Name = "txtTENPO_33"
-        Me.txtTENPO_33.Size = New System.Drawing.Size(52, C_移動先店舗)
+        Me.txtTENPO_33.Size = New System.Drawing.Size(52, 23)
         Me.txtTENPO_33.TabIndex = 386
         Me.txtTENPO_33.Text = " "
         Me.txtTENPO_33.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -2147,7 +2147,7 @@ Partial Class mFrmMT0732
         Me.txtKOSU_32.Font = New System.Drawing.Font("ＭＳ ゴシック", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txtKOSU_32.Location = New System.Drawing.Point(900, 80)
         Me.txtKOSU_32.Name = "txtKOSU_32"
-        Me.txtKOSU_32.Size = New System.Drawing.Size(76, C_移動先店舗)
+        Me.txtKOSU_32.Size = New System.Drawing.Size(76, 23)
         Me.txtKOSU_32.TabIndex = 385
         Me.txtKOSU_32.Text = " "
         Me.txtKOSU_32.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -2162,7 +2162,7 @@ Partial Class mFrmMT0732
         Me.lblNAME_32.ForeColor = System.Drawing.SystemColors.ControlText
         Me.lblNAME_32.Location = New System.Drawing.Point(728, 80)
         Me.lblNAME_32.Name = "lblNAME_32"
-        Me.lblNAME_32.Size = New System.Drawing.Size(172, C_移動先店舗)
+        Me.lblNAME_32.Size = New System.Drawing.Size(172, 23)
         Me.lblNAME_32.TabIndex = 384
         Me.lblNAME_32.Text = " "
         Me.lblNAME_32.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -2173,7 +2173,7 @@ Partial Class mFrmMT0732
         Me.txtTENPO_32.Font = New System.Drawing.Font("ＭＳ ゴシック", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txtTENPO_32.Location = New System.Drawing.Point(676, 80)
         Me.txtTENPO_32.Name = "txtTENPO_32"
-        Me.txtTENPO_32.Size = New System.Drawing.Size(52, C_移動先店舗)
+        Me.txtTENPO_32.Size = New System.Drawing.Size(52, 23)
         Me.txtTENPO_32.TabIndex = 383
         Me.txtTENPO_32.Text = " "
         Me.txtTENPO_32.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -2184,7 +2184,7 @@ Partial Class mFrmMT0732
         Me.txtKOSU_31.Font = New System.Drawing.Font("ＭＳ ゴシック", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txtKOSU_31.Location = New System.Drawing.Point(900, 56)
         Me.txtKOSU_31.Name = "txtKOSU_31"
-        Me.txtKOSU_31.Size = New System.Drawing.Size(76, C_移動先店舗)
+        Me.txtKOSU_31.Size = New System.Drawing.Size(76, 23)
         Me.txtKOSU_31.TabIndex = 382
         Me.txtKOSU_31.Text = " "
         Me.txtKOSU_31.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -2199,7 +2199,7 @@ Partial Class mFrmMT0732
         Me.lblNAME_31.ForeColor = System.Drawing.SystemColors.ControlText
         Me.lblNAME_31.Location = New System.Drawing.Point(728, 56)
         Me.lblNAME_31.Name = "lblNAME_31"
-        Me.lblNAME_31.Size = New System.Drawing.Size(172, C_移動先店舗)
+        Me.lblNAME_31.Size = New System.Drawing.Size(172, 23)
         Me.lblNAME_31.TabIndex = 381
         Me.lblNAME_31.Text = " "
         Me.lblNAME_31.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -2210,7 +2210,7 @@ Partial Class mFrmMT0732
         Me.txtTENPO_31.Font = New System.Drawing.Font("ＭＳ ゴシック", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txtTENPO_31.Location = New System.Drawing.Point(676, 56)
         Me.txtTENPO_31.Name = "txtTENPO_31"
-        Me.txtTENPO_31.Size = New System.Drawing.Size(52, C_移動先店舗)
+        Me.txtTENPO_31.Size = New System.Drawing.Size(52, 23)
         Me.txtTENPO_31.TabIndex = 380
         Me.txtTENPO_31.Text = " "
         Me.txtTENPO_31.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
