@@ -109,17 +109,16 @@ Partial Public Class mFrmMT0732
         CntFP.mcntFPcolFColor(13) = Color.Black
 
         ' Slots 13 and 17 reuse the F1 and F5 captions with a trailing space and start disabled.
-        ' They are covered by the Fkey loop only if C_年月 is at least their index.
+        ' Both lie within the Fkey loop below, which covers keys 1 to 24.
         CntFP.mcntFPintF_FUNC(17) = False
         CntFP.mcntFPstrL_NAME(17) = "F5 "
         CntFP.mcntFPstrB_NAME(17) = "設定"
         CntFP.mcntFPcolBColor(17) = Color.LightGray
         CntFP.mcntFPcolFColor(17) = Color.Black
 
-        ' Snapshots the enabled flags of keys 1 to C_年月 into Fkey so that subFkey_Function can put
-        ' them back later. The snapshot is taken here, so F5 to F8 are recorded as disabled, and
-        ' any key index above C_年月 is neither saved nor restored.
-        For intI As Integer = 1 To C_年月
+        ' Snapshots the enabled flags of keys 1 to 24 into Fkey so that subFkey_Function can put
+        ' them back later. The snapshot is taken here, so F5 to F8 are recorded as disabled.
+        For intI As Integer = 1 To 24
             Fkey(intI) = CntFP.mcntFPintF_FUNC(intI)
         Next
 
@@ -154,8 +153,7 @@ Partial Public Class mFrmMT0732
 
     ''' <summary>
     ''' Slot n of mtxtTenpo, mtxtKOSU and mlblNAME holds the controls with suffix n, for n from 1 to
-    ''' 45. Where a named constant is used, it must keep the number of its control, for example C_商品
-    ''' with _10. Otherwise one slot is assigned twice and another is left empty.
+    ''' 45.
     ''' </summary>
     Private Sub subTxt_Lbl_Set()
 
@@ -170,40 +168,38 @@ Partial Public Class mFrmMT0732
         mtxtTenpo(8) = txtTENPO_08
         mtxtTenpo(9) = txtTENPO_09
 
-        ' These constants are also the field indexes passed to sub各項目定義変換処理, so the text box,
-        ' quantity box, label and item definition for a field all share one index.
-        mtxtTenpo(C_商品) = txtTENPO_10
-        mtxtTenpo(C_担当) = txtTENPO_11
+        mtxtTenpo(10) = txtTENPO_10
+        mtxtTenpo(11) = txtTENPO_11
         mtxtTenpo(12) = txtTENPO_12
         mtxtTenpo(13) = txtTENPO_13
-        mtxtTenpo(C_酒級) = txtTENPO_14
-        mtxtTenpo(C_レジ番号) = txtTENPO_15
+        mtxtTenpo(14) = txtTENPO_14
+        mtxtTenpo(15) = txtTENPO_15
         mtxtTenpo(16) = txtTENPO_16
         mtxtTenpo(17) = txtTENPO_17
-        mtxtTenpo(C_区分) = txtTENPO_18
-        mtxtTenpo(C_振替区分) = txtTENPO_19
+        mtxtTenpo(18) = txtTENPO_18
+        mtxtTenpo(19) = txtTENPO_19
 
         mtxtTenpo(20) = txtTENPO_20
-        mtxtTenpo(C_特売) = txtTENPO_21
-        mtxtTenpo(C_委託) = txtTENPO_22
-        mtxtTenpo(C_移動先店舗) = txtTENPO_23
-        mtxtTenpo(C_年月) = txtTENPO_24
-        mtxtTenpo(C_伝票日付) = txtTENPO_25
-        mtxtTenpo(C_入荷日付) = txtTENPO_26
-        mtxtTenpo(C_発注日付) = txtTENPO_27
-        mtxtTenpo(C_ダミー1) = txtTENPO_28
-        mtxtTenpo(C_ダミー2) = txtTENPO_29
+        mtxtTenpo(21) = txtTENPO_21
+        mtxtTenpo(22) = txtTENPO_22
+        mtxtTenpo(23) = txtTENPO_23
+        mtxtTenpo(24) = txtTENPO_24
+        mtxtTenpo(25) = txtTENPO_25
+        mtxtTenpo(26) = txtTENPO_26
+        mtxtTenpo(27) = txtTENPO_27
+        mtxtTenpo(28) = txtTENPO_28
+        mtxtTenpo(29) = txtTENPO_29
 
-        mtxtTenpo(C_ダミー3) = txtTENPO_30
+        mtxtTenpo(30) = txtTENPO_30
         mtxtTenpo(31) = txtTENPO_31
         mtxtTenpo(32) = txtTENPO_32
-        mtxtTenpo(C_発注_T) = txtTENPO_33
+        mtxtTenpo(33) = txtTENPO_33
         mtxtTenpo(34) = txtTENPO_34
         mtxtTenpo(35) = txtTENPO_35
-        mtxtTenpo(C_仕入_T) = txtTENPO_36
+        mtxtTenpo(36) = txtTENPO_36
         mtxtTenpo(37) = txtTENPO_37
-        mtxtTenpo(C_移動_T) = txtTENPO_38
-        mtxtTenpo(C_棚卸_T) = txtTENPO_39
+        mtxtTenpo(38) = txtTENPO_38
+        mtxtTenpo(39) = txtTENPO_39
 
         mtxtTenpo(40) = txtTENPO_40
         mtxtTenpo(41) = txtTENPO_41
@@ -223,38 +219,38 @@ Partial Public Class mFrmMT0732
         mtxtKOSU(8) = txtKOSU_08
         mtxtKOSU(9) = txtKOSU_09
 
-        mtxtKOSU(C_商品) = txtKOSU_10
-        mtxtKOSU(C_担当) = txtKOSU_11
+        mtxtKOSU(10) = txtKOSU_10
+        mtxtKOSU(11) = txtKOSU_11
         mtxtKOSU(12) = txtKOSU_12
         mtxtKOSU(13) = txtKOSU_13
-        mtxtKOSU(C_酒級) = txtKOSU_14
-        mtxtKOSU(C_レジ番号) = txtKOSU_15
+        mtxtKOSU(14) = txtKOSU_14
+        mtxtKOSU(15) = txtKOSU_15
         mtxtKOSU(16) = txtKOSU_16
         mtxtKOSU(17) = txtKOSU_17
-        mtxtKOSU(C_区分) = txtKOSU_18
-        mtxtKOSU(C_振替区分) = txtKOSU_19
+        mtxtKOSU(18) = txtKOSU_18
+        mtxtKOSU(19) = txtKOSU_19
 
         mtxtKOSU(20) = txtKOSU_20
-        mtxtKOSU(C_特売) = txtKOSU_21
-        mtxtKOSU(C_委託) = txtKOSU_22
-        mtxtKOSU(C_移動先店舗) = txtKOSU_23
-        mtxtKOSU(C_年月) = txtKOSU_24
-        mtxtKOSU(C_伝票日付) = txtKOSU_25
-        mtxtKOSU(C_入荷日付) = txtKOSU_26
-        mtxtKOSU(C_発注日付) = txtKOSU_27
-        mtxtKOSU(C_ダミー1) = txtKOSU_28
-        mtxtKOSU(C_ダミー2) = txtKOSU_29
+        mtxtKOSU(21) = txtKOSU_21
+        mtxtKOSU(22) = txtKOSU_22
+        mtxtKOSU(23) = txtKOSU_23
+        mtxtKOSU(24) = txtKOSU_24
+        mtxtKOSU(25) = txtKOSU_25
+        mtxtKOSU(26) = txtKOSU_26
+        mtxtKOSU(27) = txtKOSU_27
+        mtxtKOSU(28) = txtKOSU_28
+        mtxtKOSU(29) = txtKOSU_29
 
-        mtxtKOSU(C_ダミー3) = txtKOSU_30
+        mtxtKOSU(30) = txtKOSU_30
         mtxtKOSU(31) = txtKOSU_31
         mtxtKOSU(32) = txtKOSU_32
-        mtxtKOSU(C_発注_T) = txtKOSU_33
+        mtxtKOSU(33) = txtKOSU_33
         mtxtKOSU(34) = txtKOSU_34
         mtxtKOSU(35) = txtKOSU_35
-        mtxtKOSU(C_仕入_T) = txtKOSU_36
+        mtxtKOSU(36) = txtKOSU_36
         mtxtKOSU(37) = txtKOSU_37
-        mtxtKOSU(C_移動_T) = txtKOSU_38
-        mtxtKOSU(C_棚卸_T) = txtKOSU_39
+        mtxtKOSU(38) = txtKOSU_38
+        mtxtKOSU(39) = txtKOSU_39
 
         mtxtKOSU(40) = txtKOSU_40
         mtxtKOSU(41) = txtKOSU_41
@@ -274,38 +270,38 @@ Partial Public Class mFrmMT0732
         mlblNAME(8) = lblNAME_08
         mlblNAME(9) = lblNAME_09
 
-        mlblNAME(C_商品) = lblNAME_10
-        mlblNAME(C_担当) = lblNAME_11
+        mlblNAME(10) = lblNAME_10
+        mlblNAME(11) = lblNAME_11
         mlblNAME(12) = lblNAME_12
         mlblNAME(13) = lblNAME_13
-        mlblNAME(C_酒級) = lblNAME_14
-        mlblNAME(C_レジ番号) = lblNAME_15
+        mlblNAME(14) = lblNAME_14
+        mlblNAME(15) = lblNAME_15
         mlblNAME(16) = lblNAME_16
         mlblNAME(17) = lblNAME_17
-        mlblNAME(C_区分) = lblNAME_18
-        mlblNAME(C_振替区分) = lblNAME_19
+        mlblNAME(18) = lblNAME_18
+        mlblNAME(19) = lblNAME_19
 
         mlblNAME(20) = lblNAME_20
-        mlblNAME(C_特売) = lblNAME_21
-        mlblNAME(C_委託) = lblNAME_22
-        mlblNAME(C_移動先店舗) = lblNAME_23
-        mlblNAME(C_年月) = lblNAME_24
-        mlblNAME(C_伝票日付) = lblNAME_25
-        mlblNAME(C_入荷日付) = lblNAME_26
-        mlblNAME(C_発注日付) = lblNAME_27
-        mlblNAME(C_ダミー1) = lblNAME_28
-        mlblNAME(C_ダミー2) = lblNAME_29
+        mlblNAME(21) = lblNAME_21
+        mlblNAME(22) = lblNAME_22
+        mlblNAME(23) = lblNAME_23
+        mlblNAME(24) = lblNAME_24
+        mlblNAME(25) = lblNAME_25
+        mlblNAME(26) = lblNAME_26
+        mlblNAME(27) = lblNAME_27
+        mlblNAME(28) = lblNAME_28
+        mlblNAME(29) = lblNAME_29
 
-        mlblNAME(C_ダミー3) = lblNAME_30
+        mlblNAME(30) = lblNAME_30
         mlblNAME(31) = lblNAME_31
         mlblNAME(32) = lblNAME_32
-        mlblNAME(C_発注_T) = lblNAME_33
+        mlblNAME(33) = lblNAME_33
         mlblNAME(34) = lblNAME_34
         mlblNAME(35) = lblNAME_35
-        mlblNAME(C_仕入_T) = lblNAME_36
+        mlblNAME(36) = lblNAME_36
         mlblNAME(37) = lblNAME_37
-        mlblNAME(C_移動_T) = lblNAME_38
-        mlblNAME(C_棚卸_T) = lblNAME_39
+        mlblNAME(38) = lblNAME_38
+        mlblNAME(39) = lblNAME_39
 
         mlblNAME(40) = lblNAME_40
         mlblNAME(41) = lblNAME_41
@@ -322,7 +318,7 @@ Partial Public Class mFrmMT0732
     ''' </summary>
     Private Sub subFkey_Function()
 
-        For intI As Integer = 1 To C_年月
+        For intI As Integer = 1 To 24
             CntFP.mcntFPintF_FUNC(intI) = Fkey(intI)
         Next
 
@@ -400,9 +396,9 @@ Partial Public Class mFrmMT0732
         ' each conversion call gets a non-empty array.
         Dim strTitle() As String
 
-        ' The title entry at index 0 gets C_酒級 as its home field before its definition is
-        ' converted.
-        gudt項目Data(0).mintHome = C_酒級
+        ' The title entry at index 0 gets the staff master (14) as its home field before its
+        ' definition is converted.
+        gudt項目Data(0).mintHome = 14
 
         '----------------------------------------
         'ＸＭＬ画面定義をデータ型に変換

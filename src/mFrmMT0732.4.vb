@@ -80,10 +80,10 @@ Partial Public Class mFrmMT0732
         frmGET = gFrmMs_Get
 
         If mintYoushiki = 4 _
-         Or mintYoushiki = C_商品 _
-         Or mintYoushiki = C_区分 _
+         Or mintYoushiki = 10 _
+         Or mintYoushiki = 18 _
          Or mintYoushiki = 20 _
-         Or mintYoushiki = C_ダミー1 Then        '書式３（入力項目Ｆｒｏｍ〜Ｔｏ）対応
+         Or mintYoushiki = 28 Then        '書式３（入力項目Ｆｒｏｍ〜Ｔｏ）対応
             If gudt項目Data(3).mintFlag = 1 Then
                 If gudt項目Data(3).mintToTxtFlag = 1 Then   'Ｆｒｏｍ〜Ｔｏ有の時
                     ' The store range becomes condition 1 only when both ends hold the same code.
