@@ -337,9 +337,9 @@ Partial Public Class mFrmMT0732
                 sub表示()
                 ' Preview, print and PDF (F5, F6, F7) are enabled only once at least one row has
                 ' been shown.
-                Fkey(5) = True
-                Fkey(6) = True
-                Fkey(7) = True
+                Fkey(F印刷) = True
+                Fkey(F即印刷) = True
+                Fkey(FＰＤＦ) = True
                 subFkey_Function()
             Else
                 With gobjCommDB
@@ -685,7 +685,7 @@ Partial Public Class mFrmMT0732
                     ' Pressing F1, F3 or F13 turns off the exit check of the store box that has
                     ' focus (Tag 5 is From, 6 is To). Leaving that box for the button then does
                     ' not validate it. Releasing the button turns both checks back on.
-                    Case Is = 1, Is = 3, Is = 13
+                    Case Is = F終了, Is = F中止, Is = F担当
                         If gintIni処理店舗 = 99999 Then
                             Select Case CInt(Me.ActiveControl.Tag)
                                 Case Is = 5
@@ -720,17 +720,17 @@ Partial Public Class mFrmMT0732
             ' F1 closes, F3 reinitialises, F5, F6 and F7 capture the screen and open the print
             ' form with gintPrintType 1, 2 and 3, F12 searches, F13 cancels back to the home item
             ' and F17 opens the key manual.
-            Case Is = 1
+            Case Is = F終了
                 Me.Close()
-            Case Is = 3
+            Case Is = F中止
                 Call sub画面初期化()
-            Case Is = 5
+            Case Is = F印刷
                 subScreenImage_Get()
                 gintPrintType = 1
                 frmPRINT.ShowDialog()
                 frmPRINT.Dispose()
                 frmPRINT = Nothing
-            Case Is = 6
+            Case Is = F即印刷
                 'データ印刷中です・・・      
                 With gobjCommDB
                     If .FncGET_MSG(24, 24) = True Then
@@ -755,7 +755,7 @@ Partial Public Class mFrmMT0732
                 End With
                 CntFP.cntsubFP_Disp(5)
                 Me.CntFP.Refresh()
-            Case Is = 7
+            Case Is = FＰＤＦ
                 ' The PDF is produced only when the save location was chosen with status 0. Other
                 ' statuses have already put their message on the panel in subPDFFile_Out.
                 If subPDFFile_Out() = 0 Then
@@ -781,7 +781,7 @@ Partial Public Class mFrmMT0732
                 CntFP.cntsubFP_Disp(5)
                 Me.CntFP.Refresh()
             ' Search stays blocked while mblnERR_On is set. Only subTANTO_OK clears it.
-            Case Is = 12
+            Case Is = F実行
                 'サーチボタン
                 If mblnERR_On = True Then
                     '検索できません 
@@ -795,11 +795,11 @@ Partial Public Class mFrmMT0732
                     '検索処理
                     subSearch_Syori()
                 End If
-            Case Is = 13
+            Case Is = F担当
                 mblnChk_Cancel = True
                 subHome_Key_Down(0)
 
-            Case Is = 17
+            Case Is = F設定
                 'ファンクションキーマニュアルを表示
                 Dim frmFKey設定 As FrmMT0732_設定
                 frmFKey設定 = New FrmMT0732_設定

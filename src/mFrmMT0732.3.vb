@@ -407,25 +407,25 @@ Partial Public Class mFrmMT0732
 
         '--- 担当者選択項目 ---
         '日付
-        strTitle = Split(mXml画面定義.Xml日付, ",") : Call sub各項目定義変換処理(strTitle, 1)
+        strTitle = Split(mXml画面定義.Xml日付, ",") : Call sub各項目定義変換処理(strTitle, C_日付)
         '時間
-        strTitle = Split(mXml画面定義.Xml時間, ",") : Call sub各項目定義変換処理(strTitle, 2)
+        strTitle = Split(mXml画面定義.Xml時間, ",") : Call sub各項目定義変換処理(strTitle, C_時間)
         '店舗
-        strTitle = Split(mXml画面定義.Xml店舗, ",") : Call sub各項目定義変換処理(strTitle, 3)
+        strTitle = Split(mXml画面定義.Xml店舗, ",") : Call sub各項目定義変換処理(strTitle, C_店舗)
 
         '--- メインコード(変更項目) ---
         '大分類
-        strTitle = Split(mXml画面定義.Xml大分類, ",") : Call sub各項目定義変換処理(strTitle, 4)
+        strTitle = Split(mXml画面定義.Xml大分類, ",") : Call sub各項目定義変換処理(strTitle, C_大分)
         '分類
-        strTitle = Split(mXml画面定義.Xml分類, ",") : Call sub各項目定義変換処理(strTitle, 5)
+        strTitle = Split(mXml画面定義.Xml分類, ",") : Call sub各項目定義変換処理(strTitle, C_分類)
         '部門
-        strTitle = Split(mXml画面定義.Xml部門, ",") : Call sub各項目定義変換処理(strTitle, 6)
+        strTitle = Split(mXml画面定義.Xml部門, ",") : Call sub各項目定義変換処理(strTitle, C_部門)
         '仕入
-        strTitle = Split(mXml画面定義.Xml仕入, ",") : Call sub各項目定義変換処理(strTitle, 7)
+        strTitle = Split(mXml画面定義.Xml仕入, ",") : Call sub各項目定義変換処理(strTitle, C_仕入)
         'メーカー
-        strTitle = Split(mXml画面定義.Xmlメーカー, ",") : Call sub各項目定義変換処理(strTitle, 8)
+        strTitle = Split(mXml画面定義.Xmlメーカー, ",") : Call sub各項目定義変換処理(strTitle, C_メーカー)
         'クラス
-        strTitle = Split(mXml画面定義.Xmlクラス, ",") : Call sub各項目定義変換処理(strTitle, 9)
+        strTitle = Split(mXml画面定義.Xmlクラス, ",") : Call sub各項目定義変換処理(strTitle, C_クラス)
         '商品
         strTitle = Split(mXml画面定義.Xml商品, ",") : Call sub各項目定義変換処理(strTitle, C_商品)
 
@@ -433,17 +433,17 @@ Partial Public Class mFrmMT0732
         '担当
         strTitle = Split(mXml画面定義.Xml担当, ",") : Call sub各項目定義変換処理(strTitle, C_担当)
         '顧客
-        strTitle = Split(mXml画面定義.Xml顧客, ",") : Call sub各項目定義変換処理(strTitle, 12)
+        strTitle = Split(mXml画面定義.Xml顧客, ",") : Call sub各項目定義変換処理(strTitle, C_顧客)
         '客層
-        strTitle = Split(mXml画面定義.Xml客層, ",") : Call sub各項目定義変換処理(strTitle, 13)
+        strTitle = Split(mXml画面定義.Xml客層, ",") : Call sub各項目定義変換処理(strTitle, C_客層)
         '酒級
         strTitle = Split(mXml画面定義.Xml酒級, ",") : Call sub各項目定義変換処理(strTitle, C_酒級)
         'レジ-番号
         strTitle = Split(mXml画面定義.Xmlレジ番号, ",") : Call sub各項目定義変換処理(strTitle, C_レジ番号)
         '棚番号
-        strTitle = Split(mXml画面定義.Xml棚番号, ",") : Call sub各項目定義変換処理(strTitle, 16)
+        strTitle = Split(mXml画面定義.Xml棚番号, ",") : Call sub各項目定義変換処理(strTitle, C_棚番号)
         '端末番号
-        strTitle = Split(mXml画面定義.Xml端末番号, ",") : Call sub各項目定義変換処理(strTitle, 17)
+        strTitle = Split(mXml画面定義.Xml端末番号, ",") : Call sub各項目定義変換処理(strTitle, C_端末番号)
 
         '--- 検索項目（変更項目）---
         '区分
@@ -451,7 +451,7 @@ Partial Public Class mFrmMT0732
         '振替区分
         strTitle = Split(mXml画面定義.Xml振替区分, ",") : Call sub各項目定義変換処理(strTitle, C_振替区分)
         '伝票番号
-        strTitle = Split(mXml画面定義.Xml伝票番号, ",") : Call sub各項目定義変換処理(strTitle, 20)
+        strTitle = Split(mXml画面定義.Xml伝票番号, ",") : Call sub各項目定義変換処理(strTitle, C_伝票番号)
         '特売
         strTitle = Split(mXml画面定義.Xml特売, ",") : Call sub各項目定義変換処理(strTitle, C_特売)
         '委託

@@ -84,8 +84,8 @@ Partial Public Class mFrmMT0732
          Or mintYoushiki = 18 _
          Or mintYoushiki = 20 _
          Or mintYoushiki = 28 Then        '書式３（入力項目Ｆｒｏｍ〜Ｔｏ）対応
-            If gudt項目Data(3).mintFlag = 1 Then
-                If gudt項目Data(3).mintToTxtFlag = 1 Then   'Ｆｒｏｍ〜Ｔｏ有の時
+            If gudt項目Data(C_店舗).mintFlag = 1 Then
+                If gudt項目Data(C_店舗).mintToTxtFlag = 1 Then   'Ｆｒｏｍ〜Ｔｏ有の時
                     ' The store range becomes condition 1 only when both ends hold the same code.
                     ' Both must hold numeric text, since CLng fails on empty or non-numeric
                     ' strings.
@@ -289,7 +289,7 @@ Partial Public Class mFrmMT0732
         Select Case intTag
             '追加
             Case 5, 6
-                intTag = 3
+                intTag = C_店舗
         End Select
         '先にハンドリングを済ませる
         If gudt項目Data(intTag).mintHome > 0 Then
@@ -333,7 +333,7 @@ Partial Public Class mFrmMT0732
             'OBJ004 MOD 20040325 END
 
             If txt店舗From.Text = Nothing Then
-                txt店舗From.Text = gudt項目Data(3).mlngInitFrom
+                txt店舗From.Text = gudt項目Data(C_店舗).mlngInitFrom
                 txt店舗From.Focus()
                 mblnERR_On = True
             Else
@@ -382,7 +382,7 @@ Partial Public Class mFrmMT0732
             'OBJ004 MOD 20040325 END
 
             If txt店舗To.Text = Nothing Then
-                txt店舗To.Text = gudt項目Data(3).mlngInitTo
+                txt店舗To.Text = gudt項目Data(C_店舗).mlngInitTo
                 txt店舗To.Focus()
                 mblnERR_On = True
             Else
@@ -425,7 +425,7 @@ Partial Public Class mFrmMT0732
     Private Sub txt店舗From_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txt店舗From.KeyDown
         ' With the copy flag on, Enter or Home copies From into To. An empty From or "0" is not
         ' copied, because 0 is the open lower bound.
-        If gudt項目Data(3).mintCopyFlag = 1 Then
+        If gudt項目Data(C_店舗).mintCopyFlag = 1 Then
             If e.KeyCode = Keys.Enter Or e.KeyCode = Keys.Home Then
                 If txt店舗From.Text = Nothing Then
                     Exit Sub
@@ -441,7 +441,7 @@ Partial Public Class mFrmMT0732
 
     Private Sub lbl店舗_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lbl店舗.MouseClick
         ' A label click opens the lookup only in single-value mode.
-        If gudt項目Data(3).mintToTxtFlag <> 1 Then
+        If gudt項目Data(C_店舗).mintToTxtFlag <> 1 Then
             Call subタグ処理()
         End If
     End Sub
@@ -450,24 +450,24 @@ Partial Public Class mFrmMT0732
         ' While the list is open, the combo is widened to 200 so names can be read. When closed it
         ' shrinks to 20 at the _Min position, which leaves only the arrow beside the box, e.g.
         ' From at x 373 when open and 555 when closed.
-        cbo店舗From.SetBounds(C_ComboBoxX_From, gudt項目Data(3).mintPosY + 6, C_ComboBoxWidth, 20)
+        cbo店舗From.SetBounds(C_ComboBoxX_From, gudt項目Data(C_店舗).mintPosY + C_Top_B, C_ComboBoxWidth, C_ComboBoxHeight)
         cbo店舗From.MaxDropDownItems = 10
 
     End Sub
 
     Private Sub cbo店舗To_DropDown(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbo店舗To.DropDown
-        cbo店舗To.SetBounds(C_ComboBoxX_To, gudt項目Data(3).mintPosY + 6, C_ComboBoxWidth, 20)
+        cbo店舗To.SetBounds(C_ComboBoxX_To, gudt項目Data(C_店舗).mintPosY + C_Top_B, C_ComboBoxWidth, C_ComboBoxHeight)
         cbo店舗To.MaxDropDownItems = 10
     End Sub
 
     Private Sub cbo店舗From_DropDownClosed(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbo店舗From.DropDownClosed
-        cbo店舗From.SetBounds(C_ComboBoxX_From_Min, gudt項目Data(3).mintPosY + 6, 20, 20)
+        cbo店舗From.SetBounds(C_ComboBoxX_From_Min, gudt項目Data(C_店舗).mintPosY + C_Top_B, C_ComboBoxWidth_Min, C_ComboBoxHeight)
         cbo店舗From.Refresh()
         txt店舗To.Focus()
     End Sub
 
     Private Sub cbo店舗To_DropDownClosed(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbo店舗To.DropDownClosed
-        cbo店舗To.SetBounds(C_ComboBoxX_To_Min, gudt項目Data(3).mintPosY + 6, 20, 20)
+        cbo店舗To.SetBounds(C_ComboBoxX_To_Min, gudt項目Data(C_店舗).mintPosY + C_Top_B, C_ComboBoxWidth_Min, C_ComboBoxHeight)
         cbo店舗To.Refresh()
         txt店舗To.Focus()
     End Sub
@@ -493,8 +493,8 @@ Partial Public Class mFrmMT0732
     End Sub
 
     Private Sub sub検索条件設定()
-        If gudt項目Data(3).mintFlag = 1 Then
-            If gudt項目Data(3).mintToTxtFlag = 1 Then
+        If gudt項目Data(C_店舗).mintFlag = 1 Then
+            If gudt項目Data(C_店舗).mintToTxtFlag = 1 Then
                 ' The full range 0 to 99999 means no store condition. WHERE is then turned off,
                 ' but the bounds are still stored.
                 If CLng(txt店舗From.Text) = 0 And CLng(txt店舗To.Text) = 99999 Then
@@ -519,13 +519,13 @@ Partial Public Class mFrmMT0732
     ''' </summary>
     Private Sub sub画面初期化()
         If gintIni処理店舗 = 99999 Then
-            txt店舗From.Text = gudt項目Data(3).mlngInitFrom
+            txt店舗From.Text = gudt項目Data(C_店舗).mlngInitFrom
         Else
             txt店舗From.Text = gintIni処理店舗
         End If
         lbl店舗NmFrom.Text = fncTenpo_Nm_Get(CInt(txt店舗From.Text))
         If gintIni処理店舗 = 99999 Then
-            txt店舗To.Text = gudt項目Data(3).mlngInitTo
+            txt店舗To.Text = gudt項目Data(C_店舗).mlngInitTo
         Else
             txt店舗To.Text = gintIni処理店舗
         End If
@@ -546,14 +546,14 @@ Partial Public Class mFrmMT0732
 
 
         ' These Fkey flags take effect only when subFkey_Function runs next.
-        Fkey(1) = True
-        Fkey(3) = True
-        Fkey(5) = False
-        Fkey(6) = False
-        Fkey(7) = False
-        Fkey(8) = False
-        Fkey(13) = True
-        Fkey(17) = True
+        Fkey(F終了) = True
+        Fkey(F中止) = True
+        Fkey(F印刷) = False
+        Fkey(F即印刷) = False
+        Fkey(FＰＤＦ) = False
+        Fkey(FＣＳＶ) = False
+        Fkey(F担当) = True
+        Fkey(F設定) = True
 
         ' 20040111 PG移送分 START-------------------------------
         subFkey_Function()
@@ -581,25 +581,25 @@ Partial Public Class mFrmMT0732
             int配列ID = intCNT
 
             Select Case intCNT
-                Case 3                                  ' 店舗
+                Case C_店舗                             ' 店舗
                     If gudt項目Data(int配列ID).mintFlag = 1 Then
                         lbl店舗.Left = gudt項目Data(int配列ID).mintPosX
                         txt店舗From.Left = gudt項目Data(int配列ID).mintPosX + C_Left_A
                         lbl店舗から.Left = gudt項目Data(int配列ID).mintPosX + C_Left_B
                         txt店舗To.Left = gudt項目Data(int配列ID).mintPosX + C_Left_C
-                        lbl店舗.Top = gudt項目Data(int配列ID).mintPosY + 6
-                        txt店舗From.Top = gudt項目Data(int配列ID).mintPosY + 6
-                        lbl店舗から.Top = gudt項目Data(int配列ID).mintPosY + 6
-                        txt店舗To.Top = gudt項目Data(int配列ID).mintPosY + 6
+                        lbl店舗.Top = gudt項目Data(int配列ID).mintPosY + C_Top_B
+                        txt店舗From.Top = gudt項目Data(int配列ID).mintPosY + C_Top_B
+                        lbl店舗から.Top = gudt項目Data(int配列ID).mintPosY + C_Top_B
+                        txt店舗To.Top = gudt項目Data(int配列ID).mintPosY + C_Top_B
                         lbl店舗NmFrom.Left = gudt項目Data(int配列ID).mintPosX + C_Left_A
                         lbl店舗NmTo.Left = gudt項目Data(int配列ID).mintPosX + C_Left_C
                         lbl店舗Note.Left = gudt項目Data(int配列ID).mintPosX + C_Left_A
-                        lbl店舗NmFrom.Top = gudt項目Data(int配列ID).mintPosY + 34
-                        lbl店舗NmTo.Top = gudt項目Data(int配列ID).mintPosY + 34
-                        lbl店舗Note.Top = gudt項目Data(int配列ID).mintPosY + 34
+                        lbl店舗NmFrom.Top = gudt項目Data(int配列ID).mintPosY + C_Top_A
+                        lbl店舗NmTo.Top = gudt項目Data(int配列ID).mintPosY + C_Top_A
+                        lbl店舗Note.Top = gudt項目Data(int配列ID).mintPosY + C_Top_A
 
-                        cbo店舗From.Top = gudt項目Data(int配列ID).mintPosY + 6
-                        cbo店舗To.Top = gudt項目Data(int配列ID).mintPosY + 6
+                        cbo店舗From.Top = gudt項目Data(int配列ID).mintPosY + C_Top_B
+                        cbo店舗To.Top = gudt項目Data(int配列ID).mintPosY + C_Top_B
                         cbo店舗From.Left = gudt項目Data(int配列ID).mintPosX + C_Left_E
                         cbo店舗To.Left = gudt項目Data(int配列ID).mintPosX + C_Left_F
 
