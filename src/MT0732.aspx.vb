@@ -166,7 +166,6 @@ Partial Public Class mFrmMT0732
         gobjCommDB.mstrCSV_Write_Filter_Chk = ".PDF"
         '保存場所取得
         gobjCommDB.pfcCSV_Write_Main()
-        Dim strCSV_File As String = gobjCommDB.mstrCSV_Write_File_Name
         ' The save-dialog status is returned to the caller. Each case only chooses which message
         ' goes on the panel.
         subPDFFile_Out = gobjCommDB.mintCSV_Write_Status
@@ -212,19 +211,18 @@ Partial Public Class mFrmMT0732
         '
         FncGet_Exec = True
         '
-        Dim intI As Integer
         Dim intTENPO_STR As Integer
         Dim intTENPO_END As Integer
         Dim strOrder As String = " TENPO "
         Dim dtbWork As System.Data.DataTable
         Dim dtvSort As System.Data.DataView
-        Dim drvWrok As System.Data.DataRowView
+        Dim drvWork As System.Data.DataRowView
 
-        intTENPO_STR = CInt(CType(txt店舗From, System.Windows.Forms.TextBox).Text)
+        intTENPO_STR = CInt(txt店舗From.Text)
         ' When gintIni処理店舗 is 99999 the To box sets the range. Otherwise only the From store is
         ' processed (store 120 gives 120 to 120). CInt fails on an empty or non-numeric box.
         If gintIni処理店舗 = 99999 Then
-            intTENPO_END = CInt(CType(txt店舗To, System.Windows.Forms.TextBox).Text)
+            intTENPO_END = CInt(txt店舗To.Text)
         Else
             intTENPO_END = intTENPO_STR
         End If
@@ -321,8 +319,8 @@ Partial Public Class mFrmMT0732
         ' relies on that.
         dtbWork = gdtbMain.Clone
         dtvSort.Sort = strOrder
-        For Each drvWrok In dtvSort
-            dtbWork.ImportRow(drvWrok.Row)
+        For Each drvWork In dtvSort
+            dtbWork.ImportRow(drvWork.Row)
         Next
         gdtbMain.Clear()
         ' gdtbMain now refers to the new table, so anything holding the old table object no longer
@@ -370,15 +368,15 @@ Partial Public Class mFrmMT0732
         Dim drMain As DataRow
         Dim i As Integer
         Dim intENDcnt As Integer
-        Dim int商品コード As Integer
+        Dim int店舗コード As Integer
         intENDcnt = gdtbTenpo.Rows.Count - 1
         For i = 0 To intENDcnt
             drGET = gdtbTenpo.Rows(i)
-            int商品コード = CInt(drGET("CD"))
-            If int商品コード >= inttenpo_s And int商品コード <= inttenpo_e Then
+            int店舗コード = CInt(drGET("CD"))
+            If int店舗コード >= inttenpo_s And int店舗コード <= inttenpo_e Then
                 drMain = gdtbMain.NewRow
 
-                drMain("TENPO") = int商品コード
+                drMain("TENPO") = int店舗コード
                 drMain("NAME") = CStr(drGET("NM"))
 
                 gdtbMain.Rows.Add(drMain)
@@ -486,7 +484,7 @@ Partial Public Class mFrmMT0732
 
 #Region "ラベル無理矢理クリック処理"
 
-    Private Sub Label13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblNAME_33.Click
+    Private Sub lblNAME_33_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblNAME_33.Click
         '
     End Sub
 #End Region
@@ -552,12 +550,12 @@ Partial Public Class mFrmMT0732
     '********************************************************************
     '　【明細処理】の行単位の処理													*
     '********************************************************************
-    Private Sub subRowData_Syori(ByVal intTYpe As Integer, ByVal dROW As DataRow)
+    Private Sub subRowData_Syori(ByVal intType As Integer, ByVal dROW As DataRow)
         '
         Dim rowFind As DataRow
         Dim pk(0) As Object
 
-        If intTYpe = 0 Then
+        If intType = 0 Then
             ' Type 0 rows carry the store in TENPO and type 1 rows in GTENPO. FncGet_Exec only
             ' passes type 1.
             mintTENPO = CInt(dROW("TENPO"))
@@ -569,9 +567,9 @@ Partial Public Class mFrmMT0732
         ' inserted, so it still appears with its name from fncTenpo_Nm_Get.
         rowFind = gdtbMain.Rows.Find(pk)
         If rowFind Is Nothing Then
-            Call subMain_Insert(intTYpe, dROW)
+            Call subMain_Insert(intType, dROW)
         Else
-            Call subMain_Update(intTYpe, rowFind, dROW)
+            Call subMain_Update(intType, rowFind, dROW)
         End If
     End Sub
 
@@ -610,60 +608,60 @@ Partial Public Class mFrmMT0732
     '
     Private Sub sub表示()
 
-        Dim mintFOR_CNT As Integer
-        Dim mintCNT As Integer
-        Dim mintENDコード As Integer
+        Dim intFOR_CNT As Integer
+        Dim intCNT As Integer
+        Dim intENDコード As Integer
         Dim drMain As DataRow
-        Dim mint金額 As Integer
+        Dim int個数 As Integer
 
         'テキスト初期化
-        mintENDコード = gdtbMain.Rows.Count - 1
+        intENDコード = gdtbMain.Rows.Count - 1
         ' The control arrays are used from index 1 to 45. All 45 slots are hidden and reset first
         ' so a shorter result does not leave rows from the previous search on screen.
-        For mintCNT = 1 To 45
-            mtxtTenpo(mintCNT).Visible = False
-            mtxtKOSU(mintCNT).Visible = False
-            mlblNAME(mintCNT).Visible = False
+        For intCNT = 1 To 45
+            mtxtTenpo(intCNT).Visible = False
+            mtxtKOSU(intCNT).Visible = False
+            mlblNAME(intCNT).Visible = False
 
             'ロックの初期化
-            mtxtTenpo(mintCNT).ReadOnly = True
-            mtxtKOSU(mintCNT).ReadOnly = True
+            mtxtTenpo(intCNT).ReadOnly = True
+            mtxtKOSU(intCNT).ReadOnly = True
 
             'バックカラーの初期化
-            mtxtTenpo(mintCNT).BackColor = Color.White
-            mtxtKOSU(mintCNT).BackColor = Color.White
+            mtxtTenpo(intCNT).BackColor = Color.White
+            mtxtKOSU(intCNT).BackColor = Color.White
             'フォアカラーの初期化
-            mlblNAME(mintCNT).ForeColor = Color.Black
+            mlblNAME(intCNT).ForeColor = Color.Black
 
         Next
 
         'テキスト表示
-        If mintENDコード > 44 Then
+        If intENDコード > 44 Then
             ' More than 45 rows are cut to the first 45 in store-code order. With 50 rows,
             ' positions 0 to 44 go to slots 1 to 45 and the last 5 stores are not shown.
             MsgBox("表示店舗は最高４５店舗です。それ以上は表示できません。")
-            mintENDコード = 44
+            intENDコード = 44
         End If
         '
-        For mintFOR_CNT = 0 To mintENDコード
-            drMain = gdtbMain.Rows(mintFOR_CNT)
-            mintCNT = mintFOR_CNT + 1
-            mtxtTenpo(mintCNT).Visible = True
-            mtxtKOSU(mintCNT).Visible = True
-            mlblNAME(mintCNT).Visible = True
+        For intFOR_CNT = 0 To intENDコード
+            drMain = gdtbMain.Rows(intFOR_CNT)
+            intCNT = intFOR_CNT + 1
+            mtxtTenpo(intCNT).Visible = True
+            mtxtKOSU(intCNT).Visible = True
+            mlblNAME(intCNT).Visible = True
 
-            mtxtTenpo(mintCNT).Text = Format(CInt(drMain("TENPO")), "#0")
-            mlblNAME(mintCNT).Text = CType(drMain("NAME"), String)
+            mtxtTenpo(intCNT).Text = Format(CInt(drMain("TENPO")), "#0")
+            mlblNAME(intCNT).Text = CType(drMain("NAME"), String)
             ' CInt rounds the Decimal total to an integer, with halves going to the even number. A
             ' total of 0.4 or 0.5 becomes 0, is highlighted as zero and displays as "0". A total
             ' beyond the Integer range fails.
-            mint金額 = CInt(drMain("KOSU"))
-            If mint金額 = 0 Then
-                mtxtKOSU(mintCNT).BackColor = Color.LightPink
-                mlblNAME(mintCNT).ForeColor = Color.Red
+            int個数 = CInt(drMain("KOSU"))
+            If int個数 = 0 Then
+                mtxtKOSU(intCNT).BackColor = Color.LightPink
+                mlblNAME(intCNT).ForeColor = Color.Red
             End If
             ' "#,##0" groups thousands, so 12345 displays as "12,345".
-            mtxtKOSU(mintCNT).Text = Format(mint金額, "#,##0")
+            mtxtKOSU(intCNT).Text = Format(int個数, "#,##0")
 
         Next
 

@@ -65,25 +65,25 @@ Partial Public Class mFrmMT0732
 
     Private Sub subHome_Key_Down(ByVal intTag As Integer)
 
-        Dim mintYoushiki As Integer         'Homeボタンのクリックがどの条件を指すかを一時入れておく変数
-        mintYoushiki = gudt項目Data(intTag).mintHome
+        Dim intYoushiki As Integer         'Homeボタンのクリックがどの条件を指すかを一時入れておく変数
+        intYoushiki = gudt項目Data(intTag).mintHome
 
         Dim frmGET As frmMASTER_GET.mfrmMASTER_GET
-        Dim mintFrmFlag As Integer
+        Dim intFrmFlag As Integer
 
         '初期化
         mstrCd = ""
         mstrNm = ""
         mintHomeFlag = 0
-        mintFrmFlag = 0
+        intFrmFlag = 0
 
         frmGET = gFrmMs_Get
 
-        If mintYoushiki = 4 _
-         Or mintYoushiki = 10 _
-         Or mintYoushiki = 18 _
-         Or mintYoushiki = 20 _
-         Or mintYoushiki = 28 Then        '書式３（入力項目Ｆｒｏｍ〜Ｔｏ）対応
+        If intYoushiki = 4 _
+         Or intYoushiki = 10 _
+         Or intYoushiki = 18 _
+         Or intYoushiki = 20 _
+         Or intYoushiki = 28 Then        '書式３（入力項目Ｆｒｏｍ〜Ｔｏ）対応
             If gudt項目Data(C_店舗).mintFlag = 1 Then
                 If gudt項目Data(C_店舗).mintToTxtFlag = 1 Then   'Ｆｒｏｍ〜Ｔｏ有の時
                     ' The store range becomes condition 1 only when both ends hold the same code.
@@ -92,13 +92,13 @@ Partial Public Class mFrmMT0732
                     If txt店舗From.Text = txt店舗To.Text Then   '画面にデータが入ってて一致している時は、Ｆｒｏｍ〜Ｔｏの条件にセット　11/06/08 ADD START
                         frmGET.mlngInCond1_From = CLng(txt店舗From.Text)
                         frmGET.mlngInCond1_To = CLng(txt店舗To.Text)
-                        mintFrmFlag = 1
+                        intFrmFlag = 1
                     End If
 
                 Else
                     frmGET.mlngInCond1_From = CLng(txt店舗From.Text)
                     frmGET.mlngInCond1_To = CLng(txt店舗From.Text)
-                    mintFrmFlag = 1
+                    intFrmFlag = 1
                 End If
             End If
         Else                                    '  Else Homeボタンを押された時に条件を初期化する。
@@ -106,12 +106,12 @@ Partial Public Class mFrmMT0732
             frmGET.mstrInCond1_Name = ""
             frmGET.mlngInCond1_From = 0
             frmGET.mlngInCond1_To = 0
-            mintFrmFlag = 1
+            intFrmFlag = 1
         End If
 
         ' If the flag stays 0, no dialog is shown and condition 2 is left as it was. This happens
         ' when the store item is hidden, or when From and To hold different codes.
-        If mintFrmFlag = 1 Then
+        If intFrmFlag = 1 Then
             '初期化
             frmGET.mblnInCond2_Flag = False
             frmGET.mstrInCond2_Name = ""
@@ -119,7 +119,7 @@ Partial Public Class mFrmMT0732
             frmGET.mlngInCond2_To = 0
 
             '共通項目
-            frmGET.mintInMaster = mintYoushiki      'マスター指定（ 1 = 部門マスター ）
+            frmGET.mintInMaster = intYoushiki      'マスター指定（ 1 = 部門マスター ）
             frmGET.mintInKaisya = gintIni会社       '会社指定     （ 会社コード ）
 
             ' Set before the dialog takes focus, so the LostFocus handlers skip their checks while
@@ -146,60 +146,60 @@ Partial Public Class mFrmMT0732
                     Case 3      '店
                         ' "#" placeholders give no leading zeros, so code 7 becomes "7" and 0
                         ' becomes "0".
-                        mstrCd = CStr(Format(frmGET.mlngOutCD, "####0"))
+                        mstrCd = Format(frmGET.mlngOutCD, "####0")
                         mstrNm = gFrmMs_Get.mstrOutNM
                         '移動元・先のフォーカスを当てる様に
                         SelectNextControl(Me.ActiveControl, True, True, True, True)
                     Case 4      '大分類
-                        mstrCd = CStr(Format(frmGET.mlngOutCD, "###0"))
+                        mstrCd = Format(frmGET.mlngOutCD, "###0")
                         mstrNm = gFrmMs_Get.mstrOutNM
                         SelectNextControl(Me.ActiveControl, True, True, True, True)
                     Case 5      '分類
-                        mstrCd = CStr(Format(frmGET.mlngOutCD, "###0"))
+                        mstrCd = Format(frmGET.mlngOutCD, "###0")
                         mstrNm = gFrmMs_Get.mstrOutNM
                         SelectNextControl(Me.ActiveControl, True, True, True, True)
                     Case 6      '部門
-                        mstrCd = CStr(Format(frmGET.mlngOutCD, "###0"))
+                        mstrCd = Format(frmGET.mlngOutCD, "###0")
                         mstrNm = gFrmMs_Get.mstrOutNM
                         SelectNextControl(Me.ActiveControl, True, True, True, True)
                     Case 7      '仕入先
-                        mstrCd = CStr(Format(frmGET.mlngOutCD, "###0"))
+                        mstrCd = Format(frmGET.mlngOutCD, "###0")
                         mstrNm = gFrmMs_Get.mstrOutNM
                         SelectNextControl(Me.ActiveControl, True, True, True, True)
                     Case 8      'メーカー
-                        mstrCd = CStr(Format(frmGET.mlngOutCD, "#####0"))
+                        mstrCd = Format(frmGET.mlngOutCD, "#####0")
                         mstrNm = gFrmMs_Get.mstrOutNM
                         SelectNextControl(Me.ActiveControl, True, True, True, True)
                     Case 9      'クラス
-                        mstrCd = CStr(Format(frmGET.mlngOutCD, "########0"))
+                        mstrCd = Format(frmGET.mlngOutCD, "########0")
                         mstrNm = gFrmMs_Get.mstrOutNM
                         SelectNextControl(Me.ActiveControl, True, True, True, True)
                     Case 10      '商品
-                        mstrCd = CStr(Format(frmGET.mlngOutCD, "############0"))
+                        mstrCd = Format(frmGET.mlngOutCD, "############0")
                         mstrNm = gFrmMs_Get.mstrOutNM
                         SelectNextControl(Me.ActiveControl, True, True, True, True)
                     Case 14     '担当者
-                        mstrCd = CStr(Format(frmGET.mlngOutCD, "####0"))
+                        mstrCd = Format(frmGET.mlngOutCD, "####0")
                         mstrNm = gFrmMs_Get.mstrOutNM
                         SelectNextControl(Me.ActiveControl, True, True, True, True)
                     Case 22     '取消原番号
-                        mstrCd = CStr(Format(frmGET.mlngOutCD, "############0"))
+                        mstrCd = Format(frmGET.mlngOutCD, "############0")
                         mstrNm = gFrmMs_Get.mstrOutNM
                         SelectNextControl(Me.ActiveControl, True, True, True, True)
                     Case 23     '端末
-                        mstrCd = CStr(Format(frmGET.mlngOutCD, "###0"))
+                        mstrCd = Format(frmGET.mlngOutCD, "###0")
                         mstrNm = gFrmMs_Get.mstrOutNM
                         SelectNextControl(Me.ActiveControl, True, True, True, True)
                     Case 18     '区分
-                        mstrCd = CStr(Format(frmGET.mlngOutCD, "##0"))
+                        mstrCd = Format(frmGET.mlngOutCD, "##0")
                         mstrNm = gFrmMs_Get.mstrOutNM
                         SelectNextControl(Me.ActiveControl, True, True, True, True)
                     Case 20     '振替区分
-                        mstrCd = CStr(Format(frmGET.mlngOutCD, "##0"))
+                        mstrCd = Format(frmGET.mlngOutCD, "##0")
                         mstrNm = gFrmMs_Get.mstrOutNM
                         SelectNextControl(Me.ActiveControl, True, True, True, True)
                     Case 28     'ダミー1
-                        mstrCd = CStr(Format(frmGET.mlngOutCD, "##0"))
+                        mstrCd = Format(frmGET.mlngOutCD, "##0")
                         mstrNm = gFrmMs_Get.mstrOutNM
                         SelectNextControl(Me.ActiveControl, True, True, True, True)
                 End Select
@@ -232,7 +232,6 @@ Partial Public Class mFrmMT0732
     ''' existing column name throws.
     ''' </summary>
     Private Sub subGetTenpoNM()
-        Dim strSQL As String = ""
         Dim ca(0) As DataColumn
 
         '店舗コード
