@@ -1,4 +1,0 @@
-Partial Public Class mFrmMT0732
-    Inherits System.Windows.Forms.Form
-
-End Class
